@@ -469,7 +469,7 @@ Public Class Download_invoices_by_vendor_tax_ID_Expressions
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Activities", "4.0.0.0")> _
     <System.ComponentModel.BrowsableAttribute(false)> _
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
-    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+    Public Function CanExecuteExpression(ByVal type As Type, ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
         ' The blocks are tested in order and the first match wins. Reordering them changes
         ' which id, and therefore which data context, a text maps to.
         If ((isReference = false)  _

@@ -16,7 +16,6 @@ using Microsoft.VisualBasic.Activities;
 using UiPath;
 using UiPath.Core;
 using UiPath.Core.Activities;
-using UiPath.Shared.Activities;
 using UiPath.UIAutomationNext.Activities;
 using UiPath.UIAutomationNext.Contracts;
 using UiPath.UIAutomationNext.Enums;
@@ -44,13 +43,14 @@ namespace UiPath_VelriRen
         public InArgument<string> URL { get; set; }
 
         /// <summary>
-        /// In/out because the browser-check workflow may replace the element, and the application
-        /// card writes its final element back. After a run, the caller's variable holds whatever
-        /// element the card ended on.
+        /// Seconds, not milliseconds. It is converted to double for every UI activity's Timeout.
+        /// Each wait is bounded separately, so the worst case adds up. With the default of 5, the
+        /// card, two check-state waits, two type-into waits and one click can together take about 6
+        /// × 5 = 30 seconds before failing.
         /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input/Output")]
+        [System.ComponentModel.CategoryAttribute("Input")]
         [System.Activities.RequiredArgumentAttribute()]
-        public InOutArgument<UiPath.Core.UiElement> Browser { get; set; }
+        public InArgument<int> TimeoutDesired { get; set; }
 
         /// <summary>
         /// Typed as plain text into the email field. The same value is not used to build the
@@ -69,14 +69,13 @@ namespace UiPath_VelriRen
         public InArgument<System.Security.SecureString> Password { get; set; }
 
         /// <summary>
-        /// Seconds, not milliseconds. It is converted to double for every UI activity's Timeout.
-        /// Each wait is bounded separately, so the worst case adds up. With the default of 5, the
-        /// card, two check-state waits, two type-into waits and one click can together take about 6
-        /// × 5 = 30 seconds before failing.
+        /// In/out because the browser-check workflow may replace the element, and the application
+        /// card writes its final element back. After a run, the caller's variable holds whatever
+        /// element the card ended on.
         /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input")]
+        [System.ComponentModel.CategoryAttribute("Input/Output")]
         [System.Activities.RequiredArgumentAttribute()]
-        public InArgument<int> TimeoutDesired { get; set; }
+        public InOutArgument<UiPath.Core.UiElement> Browser { get; set; }
 
         /// <summary>
         /// Sets design-time default values and registers what the VB expressions need to compile.
@@ -93,7 +92,7 @@ namespace UiPath_VelriRen
             // A VB expression rather than a literal, because a SecureString cannot be stored as a
             // constant. The default password is produced at evaluation time through
             // NetworkCredential.SecurePassword.
-            string vbValue = "New System.net.NetworkCredential(\"\", \"PASSWORD_PLACEHOLDER\").SecurePassword";
+            string vbValue = "New System.net.NetworkCredential(\"\", \"asdf\").SecurePassword";
             string literalDisplayName1 = "Literal<Int32>";
             // Each default wraps a Literal with EvaluationOrder -1, the same pattern used for
             // every literal argument below. Keep it that way when adding arguments so all of them
@@ -203,7 +202,7 @@ namespace UiPath_VelriRen
             // Binds the precompiled expression root, so the VB expressions above are served by the
             // compiled class instead of being parsed at run time. If an expression's text is
             // changed here, the compiled root must match it, or it will not be found.
-            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation((object)this, (System.Activities.XamlIntegration.ICompiledExpressionRoot)new Namespace_c56b.Login_Acme_Expressions((System.Activities.Activity)this));
+            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation((object)this, (System.Activities.XamlIntegration.ICompiledExpressionRoot)new Namespace_456d.Login_Acme_Expressions((System.Activities.Activity)this));
         }
 
         /// <summary>

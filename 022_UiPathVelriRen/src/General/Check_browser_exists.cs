@@ -7,12 +7,8 @@ namespace UiPath_VelriRen.General {
     [System.ComponentModel.DescriptionAttribute("UPTF000000B4eyI8SGVscExpbms+a19fQmFja2luZ0ZpZWxkIjpudWxsLCI8SW5pdGlhbFRvb2x0aXA+a19fQmFja2luZ0ZpZWxkIjpudWxsLCI8VG9vbHRpcD5rX19CYWNraW5nRmllbGQiOm51bGwsIjxWZXJzaW9uPmtfX0JhY2tpbmdGaWVsZCI6MX0=")]
     [System.ComponentModel.DisplayNameAttribute("Check browser exists")]
     public class Check_browser_exists : System.Activities.Activity {
-        /// <summary>
-        /// In/out: when the caller passes null, this is filled with the attached login-page
-        /// browser. A non-null value is returned unchanged.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input/Output")]
-        public System.Activities.InOutArgument<UiPath.Core.UiElement> Browser { get; set; }
+        [System.ComponentModel.CategoryAttribute("Input")]
+        public System.Activities.InArgument<string> URL { get; set; }
         
         /// <summary>
         /// Read only on the path that creates a browser. False logs a trace message instead of
@@ -21,8 +17,12 @@ namespace UiPath_VelriRen.General {
         [System.ComponentModel.CategoryAttribute("Input")]
         public System.Activities.InArgument<bool> ShouldMaximize { get; set; }
         
-        [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<string> URL { get; set; }
+        /// <summary>
+        /// In/out: when the caller passes null, this is filled with the attached login-page
+        /// browser. A non-null value is returned unchanged.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input/Output")]
+        public System.Activities.InOutArgument<UiPath.Core.UiElement> Browser { get; set; }
         
         public Check_browser_exists() {
             // This must exist before anything calls InitFromConstructor. GetImplementation also

@@ -4,14 +4,12 @@ using System.ComponentModel;
 using System.Activities;
 using System.Activities.Expressions;
 using System.Activities.Statements;
-using System.Activities.Validation;
 using System.Activities.XamlIntegration;
 using System.Data;
 using System.Drawing;
 using Microsoft.VisualBasic.Activities;
 using UiPath.Core;
 using UiPath.Core.Activities;
-using UiPath.Shared.Activities;
 using UiPath.UIAutomationNext.Activities;
 using UiPath.UIAutomationNext.Enums;
 using UiPath.UIAutomationNext.Models.ExtractData;
@@ -22,14 +20,6 @@ namespace UiPath_VelriRen.Invoices {
     [System.ComponentModel.DisplayNameAttribute("Download all invoices")]
     [System.ComponentModel.DescriptionAttribute("UPTF000000B4eyI8SGVscExpbms+a19fQmFja2luZ0ZpZWxkIjpudWxsLCI8SW5pdGlhbFRvb2x0aXA+a19fQmFja2luZ0ZpZWxkIjpudWxsLCI8VG9vbHRpcD5rX19CYWNraW5nRmllbGQiOm51bGwsIjxWZXJzaW9uPmtfX0JhY2tpbmdGaWVsZCI6MX0=")]
     public class Download_all_invoices : Activity {
-        /// <summary>
-        /// The browser element is passed to navigation and to the application card. The card writes
-        /// the element it used back into this argument.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input/Output")]
-        [System.Activities.RequiredArgumentAttribute()]
-        public InOutArgument<UiElement> Browser { get; set; }
-
         /// <summary>
         /// Integer timeout that is converted to a double for the click and the card.
         /// </summary>
@@ -44,6 +34,14 @@ namespace UiPath_VelriRen.Invoices {
         [System.ComponentModel.CategoryAttribute("Output")]
         [System.Activities.RequiredArgumentAttribute()]
         public OutArgument<System.Data.DataTable> ExtractedInvoices { get; set; }
+
+        /// <summary>
+        /// The browser element is passed to navigation and to the application card. The card writes
+        /// the element it used back into this argument.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input/Output")]
+        [System.Activities.RequiredArgumentAttribute()]
+        public InOutArgument<UiElement> Browser { get; set; }
 
         public Download_all_invoices() {
             // Must be assigned before Implementation is set, because GetImplementation copies this

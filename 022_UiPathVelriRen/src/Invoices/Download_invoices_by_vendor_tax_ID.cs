@@ -39,10 +39,6 @@ namespace UiPath_VelriRen.Invoices
         private const string ResultsPageScope = "<html title='ACME System 1 - Search Results' />";
         private const string SearchPageUrl = "https://acme-test.uipath.com/invoices/search";
 
-        [Category("Input/Output")]
-        [RequiredArgument]
-        public InOutArgument<UiElement> Browser { get; set; }
-
         [Category("Input")]
         [RequiredArgument]
         public InArgument<int> TimeoutDesired { get; set; }
@@ -54,6 +50,10 @@ namespace UiPath_VelriRen.Invoices
         [Category("Output")]
         [RequiredArgument]
         public OutArgument<DataTable> ExtractedInvoices { get; set; }
+
+        [Category("Input/Output")]
+        [RequiredArgument]
+        public InOutArgument<UiElement> Browser { get; set; }
 
         public Download_invoices_by_vendor_tax_ID()
         {
@@ -97,7 +97,7 @@ namespace UiPath_VelriRen.Invoices
             Implementation = new Func<System.Activities.Activity>(GetImplementation);
             // The expression root has to be registered, or the VisualBasicValue and
             // VisualBasicReference strings used here have no compiled form to run against.
-            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_93ce.Download_invoices_by_vendor_tax_ID_Expressions(this));
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_4c6d94b8025e485.Download_invoices_by_vendor_tax_ID_Expressions(this));
         }
 
         private System.Activities.Activity GetImplementation()
@@ -465,7 +465,44 @@ namespace UiPath_VelriRen.Invoices
             main.Activities.Add((NApplicationCard)Init(useBrowser, "NApplicationCard_1"));
             main.Activities.Add((LogMessage)Init(logEnd, "LogMessage_2"));
 
-            return (Sequence)Init(main, "Sequence_1");
+            Init(main, "Sequence_1");
+            return __UiPath_VelriRen.Invoices.Download_invoices_by_vendor_tax_ID__.CompilationFlags.EnableCurrentDirectoryWrapper ? WrapCurrentDirectory(main) : main;
+        }
+
+        /// <summary>
+        /// Runs the body with the library's folder as the current directory, and puts the one
+        /// before back afterwards, also when the body fails.
+        /// </summary>
+        private static System.Activities.Activity WrapCurrentDirectory(System.Activities.Activity body)
+        {
+            const string CurrentDirectory = "System.Environment.CurrentDirectory";
+            return new Sequence
+            {
+                Variables = { new Variable<string> { Name = "____currentDirectory____", Default = new VisualBasicValue<string>(CurrentDirectory) } },
+                Activities =
+                {
+                    new TryCatch
+                    {
+                        Try = new Sequence
+                        {
+                            Activities =
+                            {
+                                new Assign
+                                {
+                                    To = new OutArgument<string>(new VisualBasicReference<string>(CurrentDirectory)),
+                                    Value = new InArgument<string>(new VisualBasicValue<string>("new System.IO.FileInfo(System.Type.GetType(\"UiPath_VelriRen.Invoices.Download_invoices_by_vendor_tax_ID, UiPath.VelriRen\").Assembly.Location).Directory.FullName")),
+                                },
+                                body,
+                            },
+                        },
+                        Finally = new Assign
+                        {
+                            To = new OutArgument<string>(new VisualBasicReference<string>(CurrentDirectory)),
+                            Value = new InArgument<string>(new VisualBasicValue<string>("____currentDirectory____")),
+                        },
+                    },
+                },
+            };
         }
 
         internal Dictionary<object, string> ConstructorIdRefDictionary { get; set; }

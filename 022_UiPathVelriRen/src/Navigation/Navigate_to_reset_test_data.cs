@@ -3,7 +3,6 @@ using System;
 using System.Activities;
 using System.Activities.Expressions;
 using System.Activities.Statements;
-using System.Activities.Validation;
 using System.Activities.XamlIntegration;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -16,8 +15,6 @@ using System.Windows.Markup;
 using System.Xml;
 using UiPath.Core;
 using UiPath.Core.Activities;
-using UiPath.Platform.ObjectLibrary;
-using UiPath.Shared.Activities;
 using UiPath.UIAutomationNext.Activities;
 using UiPath.UIAutomationNext.Contracts;
 using UiPath.UIAutomationNext.Enums;
@@ -34,15 +31,6 @@ namespace UiPath_VelriRen.Navigation {
     public class Navigate_to_reset_test_data : System.Activities.Activity {
         
         /// <summary>
-        /// Browser is both read and written. It is handed to the home-page workflow, then used to
-        /// attach the application card, and the card's resulting element is stored back into it.
-        /// Because the argument is required, validation fails if nothing is bound to it.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input/Output")]
-        [System.Activities.RequiredArgumentAttribute()]
-        public System.Activities.InOutArgument<UiPath.Core.UiElement> Browser { get; set; }
-        
-        /// <summary>
         /// TimeoutDesired is required, and the same value is used as every wait in this activity.
         /// It is converted to a double wherever a timeout expects one, and it is also passed
         /// unchanged to the home-page workflow.
@@ -50,6 +38,15 @@ namespace UiPath_VelriRen.Navigation {
         [System.ComponentModel.CategoryAttribute("Input")]
         [System.Activities.RequiredArgumentAttribute()]
         public System.Activities.InArgument<int> TimeoutDesired { get; set; }
+        
+        /// <summary>
+        /// Browser is both read and written. It is handed to the home-page workflow, then used to
+        /// attach the application card, and the card's resulting element is stored back into it.
+        /// Because the argument is required, validation fails if nothing is bound to it.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input/Output")]
+        [System.Activities.RequiredArgumentAttribute()]
+        public System.Activities.InOutArgument<UiPath.Core.UiElement> Browser { get; set; }
         
         /// <summary>
         /// The ID map is created before anything else in the constructor, so that it exists before

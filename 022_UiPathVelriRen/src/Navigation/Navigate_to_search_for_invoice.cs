@@ -16,15 +16,6 @@ namespace UiPath_VelriRen.Navigation
         #region Properties
 
         /// <summary>
-        /// The browser element is passed in and written back. Both the invoked home page workflow
-        /// and the application card assign it, so the caller ends up holding whatever element they
-        /// leave behind.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input/Output")]
-        [System.Activities.RequiredArgumentAttribute()]
-        public InOutArgument<global::UiPath.Core.UiElement> Browser { get; set; }
-
-        /// <summary>
         /// This one integer feeds every timeout in the step through timeoutExpression. Each
         /// activity waits up to this value separately, so a failing run can take several multiples
         /// of it before the error is raised.
@@ -32,6 +23,15 @@ namespace UiPath_VelriRen.Navigation
         [System.ComponentModel.CategoryAttribute("Input")]
         [System.Activities.RequiredArgumentAttribute()]
         public InArgument<int> TimeoutDesired { get; set; }
+
+        /// <summary>
+        /// The browser element is passed in and written back. Both the invoked home page workflow
+        /// and the application card assign it, so the caller ends up holding whatever element they
+        /// leave behind.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input/Output")]
+        [System.Activities.RequiredArgumentAttribute()]
+        public InOutArgument<global::UiPath.Core.UiElement> Browser { get; set; }
 
         /// <summary>
         /// Holds the id references recorded during construction. Every GetImplementation call

@@ -86,7 +86,7 @@ namespace UiPath_VelriRen.Tests {
                 { "URL", LiteralArgument("https://portal.example", StringLiteralName) },
                 { "Browser", BrowserReference() },
                 { "Username", LiteralArgument("<username>", StringLiteralName) },
-                { "Password", new InArgument<SecureString>(new VisualBasicValue<SecureString>("new System.Net.NetworkCredential(\"\", \"<password>\").SecurePassword")) },
+                { "Password", new InArgument<SecureString>(new VisualBasicValue<SecureString>("new System.Net.NetworkCredential(\"\", \"asdf\").SecurePassword")) },
                 { "TimeoutDesired", LiteralArgument(5, "Literal<Int32>") }
             };
             login.DisplayName = "Invoke Login Acme workflow";

@@ -13,8 +13,6 @@ using System.Windows.Markup;
 using System.Xml;
 using UiPath.Core;
 using UiPath.Core.Activities;
-using UiPath.Platform.ObjectLibrary;
-using UiPath.Shared.Activities;
 using UiPath.UIAutomationNext.Activities;
 using UiPath.UIAutomationNext.Contracts;
 using UiPath.UIAutomationNext.Enums;
@@ -38,20 +36,20 @@ namespace UiPath_VelriRen.User_Options
 
         #line hidden
         /// <summary>
-        /// Browser element that is both used and handed back; required, so the workflow cannot run
-        /// without one.
-        /// </summary>
-        [RequiredArgument]
-        [Category("Input/Output")]
-        public InOutArgument<UiElement> Browser { get; set; }
-
-        /// <summary>
         /// Base wait time used by navigation, the attach and the click; the dialog wait is twice
         /// this value. It is passed straight to the timeout properties, so its unit is theirs.
         /// </summary>
         [RequiredArgument]
         [Category("Input")]
         public InArgument<Int32> TimeoutDesired { get; set; }
+
+        /// <summary>
+        /// Browser element that is both used and handed back; required, so the workflow cannot run
+        /// without one.
+        /// </summary>
+        [RequiredArgument]
+        [Category("Input/Output")]
+        public InOutArgument<UiElement> Browser { get; set; }
         #line default
         #pragma warning restore
 
@@ -108,7 +106,7 @@ namespace UiPath_VelriRen.User_Options
             // Points the compiled-expression lookup at the generated expressions class, so the
             // Visual Basic strings in this tree are run from precompiled code; changing an
             // expression text here without rebuilding that class leaves them out of step.
-            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new global::UiPath.VelriRen.Reset_test_data_Expressions(this));
+            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new global::Namespace_7302.Reset_test_data_Expressions(this));
         }
         #endregion
 

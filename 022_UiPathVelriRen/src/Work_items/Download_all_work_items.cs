@@ -15,11 +15,11 @@ namespace UiPath_VelriRen.Work_items
     public class Download_all_work_items : System.Activities.Activity
     {
         /// <summary>
-        /// Required. It is read by the navigation and the card, and the card writes it back.
+        /// Required. It receives the extracted rows, appended page by page.
         /// </summary>
-        [Category("Input/Output")]
+        [Category("Output")]
         [System.Activities.RequiredArgument]
-        public System.Activities.InOutArgument<UiElement> Browser { get; set; }
+        public System.Activities.OutArgument<DataTable> ExtractedWorkItems { get; set; }
         /// <summary>
         /// Required. It is passed to navigation and used, converted to double, as the timeout for
         /// both the card and the extraction.
@@ -28,11 +28,11 @@ namespace UiPath_VelriRen.Work_items
         [System.Activities.RequiredArgument]
         public System.Activities.InArgument<int> TimeoutDesired { get; set; }
         /// <summary>
-        /// Required. It receives the extracted rows, appended page by page.
+        /// Required. It is read by the navigation and the card, and the card writes it back.
         /// </summary>
-        [Category("Output")]
+        [Category("Input/Output")]
         [System.Activities.RequiredArgument]
-        public System.Activities.OutArgument<DataTable> ExtractedWorkItems { get; set; }
+        public System.Activities.InOutArgument<UiElement> Browser { get; set; }
 
         public Download_all_work_items()
         {
