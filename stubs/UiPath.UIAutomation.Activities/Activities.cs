@@ -1,4 +1,4 @@
-// Stand-in for the UiPath UI automation activities: Use Application/Browser, Click, Type Into, Check App State, Extract Table Data.
+// Stand-in for the UI automation activities: Use Application/Browser, Click, Type Into, Check App State, Extract Table Data.
 using System;
 using System.Activities;
 using System.Collections.Generic;

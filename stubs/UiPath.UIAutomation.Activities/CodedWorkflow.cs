@@ -1,4 +1,4 @@
-// Stand-in for UiPath coded workflows: a CodeActivity that runs its [Workflow] method and offers the activities as calls.
+// Stand-in for coded workflows: a CodeActivity that runs its [Workflow] method and offers the activities as calls.
 using System;
 using System.Activities;
 using System.Collections.Generic;

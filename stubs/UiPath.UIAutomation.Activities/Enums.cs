@@ -1,4 +1,4 @@
-// Stand-in for the UiPath UI automation enums: the members the workflows name (only the search steps and check mode act).
+// Stand-in for the UI automation enums: the members the workflows name (only the search steps and check mode act).
 using System;
 
 namespace UiPath.UIAutomationNext.Enums

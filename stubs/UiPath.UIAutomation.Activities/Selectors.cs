@@ -1,4 +1,4 @@
-// Stand-in for UiPath selector matching: webctrl/ctrl/html selector nodes matched against the stand-in browser's elements.
+// Stand-in for selector matching: webctrl/ctrl/html selector nodes matched against the stand-in browser's elements.
 using System;
 using System.Collections.Generic;
 using System.Linq;

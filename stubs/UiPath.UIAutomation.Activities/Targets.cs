@@ -1,4 +1,4 @@
-// Stand-in for UiPath UI automation targets: how an activity names the element (selectors) and the application (URL) it works on.
+// Stand-in for UI automation targets: how an activity names the element (selectors) and the application (URL) it works on.
 using System.Activities;
 using System.Collections.Generic;
 using System.Drawing;

@@ -1,4 +1,4 @@
-// Stand-in for the UiPath UI automation engine: finds the window and target elements and acts on them (shared by activities and coded calls).
+// Stand-in for the UI automation engine: finds the window and target elements and acts on them (shared by activities and coded calls).
 using System;
 using System.Activities;
 using AcmeSite;
