@@ -22,16 +22,17 @@ namespace System.Activities.Expressions
 
     /// <summary>
     /// The namespaces and references a text compiler would resolve names with. Every text here is
-    /// answered by a compiled root, so they are only kept.
+    /// answered by a compiled root, so nothing reads them.
     /// </summary>
     public static class TextExpression
     {
-        private static readonly ConditionalWeakTable<object, IList<string>> Namespaces = new ConditionalWeakTable<object, IList<string>>();
-        private static readonly ConditionalWeakTable<object, IList<AssemblyReference>> References = new ConditionalWeakTable<object, IList<AssemblyReference>>();
+        public static void SetNamespacesForImplementation(object target, IList<string> namespaces)
+        {
+        }
 
-        public static void SetNamespacesForImplementation(object target, IList<string> namespaces) => Namespaces.AddOrUpdate(target, namespaces);
-
-        public static void SetReferencesForImplementation(object target, IList<AssemblyReference> references) => References.AddOrUpdate(target, references);
+        public static void SetReferencesForImplementation(object target, IList<AssemblyReference> references)
+        {
+        }
     }
 
     public static class CompiledExpressionInvoker
