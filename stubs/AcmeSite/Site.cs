@@ -57,10 +57,6 @@ namespace AcmeSite
         /// <summary>Performs the element's action; returns the same page instance when nothing changes.</summary>
         public Page Click(Page page, Element element, Session session)
         {
-            if (page == null) throw new ArgumentNullException(nameof(page));
-            if (element == null) throw new ArgumentNullException(nameof(element));
-            if (session == null) throw new ArgumentNullException(nameof(session));
-            if (!page.Elements.Contains(element)) throw new ArgumentException($"{element} is not on the page '{page.Title}'.", nameof(element));
             var action = element.Action;
             if (action == null) return page;
             if (action == LogIn)

@@ -9,10 +9,7 @@ namespace UiPath.UIAutomationNext
         /// <summary>Opens a window at a URL: the site is loaded anew and only the URL's path is served.</summary>
         public BrowserWindow(string url)
         {
-            if (string.IsNullOrWhiteSpace(url)) throw new ArgumentException("A browser window needs a URL.", nameof(url));
-            url = url.Trim();
-            if (!Uri.TryCreate(url, UriKind.Absolute, out var uri) || (uri.Scheme != Uri.UriSchemeHttp && uri.Scheme != Uri.UriSchemeHttps))
-                uri = new Uri("https://" + url.TrimStart('/'));
+            var uri = new Uri(url.Trim());
             Url = uri.ToString();
             Host = uri.Host;
             Site = Site.Load();

@@ -218,16 +218,15 @@ namespace System.Activities
             var arguments = workflow.GetType().GetProperties(BindingFlags.Public | BindingFlags.Instance)
                 .Where(p => typeof(Argument).IsAssignableFrom(p.PropertyType))
                 .OrderBy(p => p.MetadataToken)
+                .Select(p => (Property: p, Location: (Location)Activator.CreateInstance(typeof(Location<>).MakeGenericType(p.PropertyType.GetGenericArguments()[0]))))
                 .ToList();
-            foreach (var property in arguments)
+            foreach (var (property, location) in arguments)
             {
-                var type = property.PropertyType.GetGenericArguments()[0];
-                frame.Add(new ArgumentReference(property.Name, type), (Location)Activator.CreateInstance(typeof(Location<>).MakeGenericType(type)));
+                frame.Add(new ArgumentReference(property.Name, property.PropertyType.GetGenericArguments()[0]), location);
             }
             var context = new ActivityContext(frame);
-            foreach (var property in arguments)
+            foreach (var (property, location) in arguments)
             {
-                var location = frame.Find(frame.References.First(r => r.Name == property.Name));
                 var own = (Argument)property.GetValue(workflow);
                 var isOut = property.PropertyType.GetGenericTypeDefinition() == typeof(OutArgument<>);
                 if (inputs != null && inputs.TryGetValue(property.Name, out var value) && !isOut)
@@ -241,9 +240,9 @@ namespace System.Activities
             }
             workflow.BuildImplementation?.Invoke()?.Run(frame);
             var outputs = new Dictionary<string, object>();
-            foreach (var property in arguments.Where(p => !typeof(InArgument).IsAssignableFrom(p.PropertyType)))
+            foreach (var (property, location) in arguments.Where(a => !typeof(InArgument).IsAssignableFrom(a.Property.PropertyType)))
             {
-                outputs[property.Name] = frame.Find(frame.References.First(r => r.Name == property.Name)).Value;
+                outputs[property.Name] = location.Value;
             }
             return outputs;
         }
