@@ -31,6 +31,18 @@ namespace UiPath.VelriRen.Tests
         }
 
         [Fact]
+        public void DownloadAllInvoicesFailsWhenTheResultsHoldNoTable()
+        {
+            var signedIn = Run.Of(Run.Login).Succeeded();
+            signedIn.Browser.Site.Invoices.Clear();
+
+            var run = Run.After(signedIn, "Invoices\\Download all invoices.xaml");
+
+            Assert.StartsWith("Extract Table Data", run.Error?.Message);
+            Assert.DoesNotContain("End downloading all invoices", run.Lines);
+        }
+
+        [Fact]
         public void DownloadInvoicesByVendorTaxIdHandsBackThatVendorsInvoicesOnly()
         {
             var before = Environment.CurrentDirectory;

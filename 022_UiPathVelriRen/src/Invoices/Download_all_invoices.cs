@@ -339,7 +339,7 @@ namespace UiPath_VelriRen.Invoices {
                                 Value = extractDataSettingsConstant, Result = null, DisplayName = unknownConstant}, EvaluationOrder = -1},
                         Timeout = null, DelayAfter = null, DelayBefore = null, Target = tableTarget,
                         ContinueOnError = new System.Activities.InArgument<System.Boolean>() {Expression = new Literal<System.Boolean>() {
-                                Value = true, Result = null, DisplayName = literalConstantDisplayName4}, EvaluationOrder = -1},
+                                Value = false, Result = null, DisplayName = literalConstantDisplayName4}, EvaluationOrder = -1},
                         ScopeIdentifier = extractDataBaseConstant, InScope = null, Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V3, DisplayName = extractionBaseConstant}, "NExtractData_2")},
                 DisplayName = invokeWorkflowFileConstant3}, "Sequence_2");
             // Root sequence, run in order: log start, navigate to the search page, click and
