@@ -320,9 +320,8 @@ namespace UiPath_VelriRen.Invoices
             noInvoicesSequence.Activities.Add((Assign)Init(assignEmptyTable, "Assign_1"));
 
             // AppendResults is true and DataTable is bound in/out, so rows are appended to
-            // whatever ExtractedInvoices already holds when the step starts. ContinueOnError is
-            // true, so if the table cannot be found or read, the run still goes on to the end log.
-            // ExtractedInvoices then keeps its incoming value, which can be null.
+            // whatever ExtractedInvoices already holds when the step starts. If the table cannot
+            // be found or read, the workflow fails.
             var extractInvoices = new NExtractData
             {
                 DataTable = new InOutArgument<DataTable>(new VisualBasicReference<DataTable>("ExtractedInvoices")),
@@ -340,7 +339,7 @@ namespace UiPath_VelriRen.Invoices
                 DelayAfter = null,
                 DelayBefore = null,
                 Target = invoicesTable,
-                ContinueOnError = new InArgument<bool>(true),
+                ContinueOnError = new InArgument<bool>(false),
                 ScopeIdentifier = null,
                 InScope = null,
                 Version = default(NActivityVersion),
