@@ -18,7 +18,7 @@ namespace UiPath_VelriRen.Tests {
     [DisplayName("Test")]
     [Description("UPTF000000B4eyI8SGVscExpbms+a19fQmFja2luZ0ZpZWxkIjpudWxsLCI8SW5pdGlhbFRvb2x0aXA+a19fQmFja2luZ0ZpZWxkIjpudWxsLCI8VG9vbHRpcD5rX19CYWNraW5nRmllbGQiOm51bGwsIjxWZXJzaW9uPmtfX0JhY2tpbmdGaWVsZCI6MX0=")]
     public class Test : Activity {
-        private const string StringLiteralName = "Literal<String>";
+        private const string StringLiteralDisplayName = "Literal<String>";
         private const string ProjectAssemblyName = "UiPath.VelriRen";
 
         private static readonly string[] ImportedNamespaces = new string[] {
@@ -74,7 +74,7 @@ namespace UiPath_VelriRen.Tests {
             checkBrowser.Arguments = new Dictionary<string, Argument> {
                 { "Browser", BrowserReference() },
                 { "ShouldMaximize", LiteralArgument(true, "Literal<Boolean>") },
-                { "URL", LiteralArgument("https://www.google.com", StringLiteralName) }
+                { "URL", LiteralArgument("https://www.google.com", StringLiteralDisplayName) }
             };
             checkBrowser.DisplayName = "Invoke Check browser exists workflow";
             // Order matters: the browser check runs first so Browser holds an open, maximized
@@ -83,9 +83,9 @@ namespace UiPath_VelriRen.Tests {
 
             var login = CreateInvoke("Login Acme.xaml");
             login.Arguments = new Dictionary<string, Argument> {
-                { "URL", LiteralArgument("https://portal.example", StringLiteralName) },
+                { "URL", LiteralArgument("https://portal.example", StringLiteralDisplayName) },
                 { "Browser", BrowserReference() },
-                { "Username", LiteralArgument("<username>", StringLiteralName) },
+                { "Username", LiteralArgument("<username>", StringLiteralDisplayName) },
                 { "Password", new InArgument<SecureString>(new VisualBasicValue<SecureString>("new System.Net.NetworkCredential(\"\", \"asdf\").SecurePassword")) },
                 { "TimeoutDesired", LiteralArgument(5, "Literal<Int32>") }
             };
@@ -103,7 +103,7 @@ namespace UiPath_VelriRen.Tests {
         /// </summary>
         private static InvokeWorkflowFile CreateInvoke(string workflowFileName) {
             return new InvokeWorkflowFile {
-                WorkflowFileName = LiteralArgument(workflowFileName, StringLiteralName),
+                WorkflowFileName = LiteralArgument(workflowFileName, StringLiteralDisplayName),
                 TargetSession = InvokeWorkflowTargetSession.Current,
                 UnSafe = false,
                 AssemblyName = ProjectAssemblyName,
