@@ -86,41 +86,41 @@ namespace UiPath_VelriRen
             // Must exist before any InitFromConstructor call. GetImplementation copies this map as
             // the starting point for its own IdRef map.
             this.ConstructorIdRefDictionary = new System.Collections.Generic.Dictionary<object, string>();
-            string literalValue = "https://www.acme-test.uipath.com";
-            string literalDisplayName = "Literal<String>";
-            string literalValue1 = "user@example.com";
+            string defaultUrl = "https://www.acme-test.uipath.com";
+            string stringLiteralDisplayName = "Literal<String>";
+            string defaultUsername = "user@example.com";
             // A VB expression rather than a literal, because a SecureString cannot be stored as a
             // constant. The default password is produced at evaluation time through
             // NetworkCredential.SecurePassword.
-            string vbValue = "New System.net.NetworkCredential(\"\", \"asdf\").SecurePassword";
-            string literalDisplayName1 = "Literal<Int32>";
+            string defaultPasswordExpression = "New System.net.NetworkCredential(\"\", \"asdf\").SecurePassword";
+            string int32LiteralDisplayName = "Literal<Int32>";
             // Each default wraps a Literal with EvaluationOrder -1, the same pattern used for
             // every literal argument below. Keep it that way when adding arguments so all of them
             // are evaluated in the same order.
             this.URL = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue,
+                Value = defaultUrl,
                 Result = null,
-                DisplayName = literalDisplayName
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             this.Username = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue1,
+                Value = defaultUsername,
                 Result = null,
-                DisplayName = literalDisplayName
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
-            this.Password = new System.Activities.InArgument<System.Security.SecureString>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Security.SecureString>(vbValue));
+            this.Password = new System.Activities.InArgument<System.Security.SecureString>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Security.SecureString>(defaultPasswordExpression));
             this.TimeoutDesired = new System.Activities.InArgument<int>(new System.Activities.Expressions.Literal<int>()
             {
                 Value = 5,
                 Result = null,
-                DisplayName = literalDisplayName1
+                DisplayName = int32LiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -216,138 +216,138 @@ namespace UiPath_VelriRen
             // constructor map. Without the copy, a second build would add duplicate entries to the
             // shared dictionary.
             this.IdRefDictionary = new System.Collections.Generic.Dictionary<object, string>(this.ConstructorIdRefDictionary);
-            string literalValue = "\"Start logging into ACME\"";
-            string literalDisplayName = "Literal<LogLevel>";
-            string literalDisplayName1 = "Log Message";
-            string literalValue1 = "General\\Check browser exists.xaml";
-            string literalDisplayName2 = "Literal<String>";
-            string literalValue2 = "UiPath.VelriRen";
-            string vbValue = "Browser";
-            string vbDisplayName = "VisualBasicReference<UiElement>";
-            string literalValue3 = "ShouldMaximize";
-            string literalDisplayName3 = "Literal<Boolean>";
-            string vbValue1 = "URL";
-            string vbDisplayName1 = "Invoke Check browser exists workflow";
+            string startMessage = "\"Start logging into ACME\"";
+            string logLevelLiteralDisplayName = "Literal<LogLevel>";
+            string logMessageDisplayName = "Log Message";
+            string checkBrowserWorkflowFileName = "General\\Check browser exists.xaml";
+            string stringLiteralDisplayName = "Literal<String>";
+            string libraryAssemblyName = "UiPath.VelriRen";
+            string browserArgumentName = "Browser";
+            string browserReferenceDisplayName = "VisualBasicReference<UiElement>";
+            string shouldMaximizeArgumentName = "ShouldMaximize";
+            string booleanLiteralDisplayName = "Literal<Boolean>";
+            string urlArgumentName = "URL";
+            string invokeCheckBrowserDisplayName = "Invoke Check browser exists workflow";
             System.Activities.ActivityAction<object> activityActionTyped = new System.Activities.ActivityAction<object>();
             System.Activities.DelegateInArgument<object> delegateInArg = new System.Activities.DelegateInArgument<object>();
             // Name of the single argument the application card passes to its body. The body never
             // reads it, but the card's Body must be an ActivityAction<object> to be accepted.
-            string delegateArgName = "WSSessionData";
-            string activityActionTypedDisplayName = "ActivityAction`1";
+            string sessionDataArgumentName = "WSSessionData";
+            string browserActionDisplayName = "ActivityAction`1";
             // Shared by every Timeout below. An int of 5 becomes 5.0 seconds, and changing this
             // one string changes every wait at once.
-            string vBExp = "Convert.ToDouble(TimeoutDesired)";
-            string vbValue2 = "Logout Acme.xaml";
-            string vbValue3 = "TimeoutDesired";
-            string vbDisplayName2 = "Invoke Logout Acme workflow";
-            string vbDisplayName3 = "Target appears";
-            string literalValue4 = "\"Not already logged in\"";
-            string vbDisplayName4 = "Target does not appear";
+            string timeoutExpression = "Convert.ToDouble(TimeoutDesired)";
+            string logoutWorkflowFileName = "Logout Acme.xaml";
+            string timeoutDesiredArgumentName = "TimeoutDesired";
+            string invokeLogoutDisplayName = "Invoke Logout Acme workflow";
+            string alreadyLoggedInBranchDisplayName = "Target appears";
+            string notLoggedInMessage = "\"Not already logged in\"";
+            string notLoggedInBranchDisplayName = "Target does not appear";
             UiPath.UIAutomationNext.TargetAnchorable targetAnchorable1 = new UiPath.UIAutomationNext.TargetAnchorable();
-            string informativeScreenshot = "656fc4c2ceca049efb670f5d53ef8866.png";
+            string greetingScreenshot = "656fc4c2ceca049efb670f5d53ef8866.png";
             // The dashboard page title scopes the greeting search. The greeting is only looked for
             // in a window whose title matches this.
-            string literalValue5 = "<html title='ACME System 1 - Dashboard' />";
-            string browserURL = "https://acme-test.uipath.com/";
-            string guid = "8283739f-346c-4e4d-b83b-524d64ea96d4";
+            string dashboardScopeSelector = "<html title='ACME System 1 - Dashboard' />";
+            string dashboardUrl = "https://acme-test.uipath.com/";
+            string alreadyLoggedInTargetGuid = "8283739f-346c-4e4d-b83b-524d64ea96d4";
             // The wildcard stands for the signed-in user's name, so the same selector matches
             // whichever user the run logs in as.
-            string literalValue6 = "<webctrl tag='H1' aaname='Welcome, * to System 1.' />";
+            string greetingSelector = "<webctrl tag='H1' aaname='Welcome, * to System 1.' />";
             // The fuzzy form also checks the heading text. It is tried only when the strict
             // selector fails, at the FuzzyAccuracy set on the target.
-            string literalValue7 = "<webctrl tag='H1' aaname='Welcome, * to System 1.' type='' check:text='Welcome,*to System 1.' />";
-            string literalValue8 = "iVBORw0KGgoAAAANSUhEUgAAA1YAAAAlCAYAAABBAniZAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAABRZSURBVHhe7ZzNkSbHrUWfTzJABsgAOcC9HJAB2muvvQygATSABsgFOUHFYfAqru4gf+rrHk6/nnsiENNdlZWZQCITQFWT//dLKaWUUkoppZQ30cKqlFJKKaWUUt5IC6tSSimllFJKeSMtrEoppZRSSinljbSwKqWUUkoppZQ30sKqlFJKKaWUUt5IC6tSSimllFJKeSP/U1j9/e9//+UPf/jDr8LPJ37++ef/tkf++te//nZnjT/zww8//Hb1ffha/ZbPDz4j/9n50L/+9a9f/fxPf/rTf9v+8Y9//LX9Tz/99FurPewB9hfP/PnPf/6fcRGuM8Y///nPX/7973//9tTnI/VenTnY9S9/+cuvdlZb7M811qN8TvB/1tj3GsKeYX/c7rfybdHZ2vUqpXwP/E9h9bTo8UIMIQCe+Mc//vHf9jfF2xPU783cS3EU/Hc+xP7w5D6FRHAH9zNJvBGSyM9YQKSe03mAzbKdSwur94ECHvtzPn9rfvzxx+t9wj79qD7wkWz6reDs0lq1sCqlfA988aeAnjie0Nt2f4bkcwdvIG/bPkX9trAqT7kprNx3J1n5MwnFKwVVymdL0FK/qbDaFbLcK2+HwkT++d4vu55CUZVrzL5jXpLcq7T5aF92P5JNvwWshxdVSAurUsr3wBeF1W3hw8Gpdn6AnpI/JUpfIynSHFpYlafcFFbyXQl7RQnd6q359MWFhOtvf/vbr0nktMdIQNhHUyHHXvsspG6ZgGKbXZt+rXof8LfJvt8C32O7ubD2/me0H+3M/0g2/b1B9+lPnFtYlVK+B74orEjodBDuiiRPGEmA9HZuF+AIhnqGpPG9Ud8trMpTbgorv49QGO3wvYSwR05/LpiwZ3JunyVRc50mvTw5lXy0LxOfgY9SBPjXqpsXCPiCF2K7F4G/N99jYcVZlV+pXFpYlVK+B74orG6LHx2gJIv+O7JKfrwYe5pg3qC+W1iVp7xSWO0ShfyTJvbHW4qCTFg+UhL5Kq4PclNYlffnoxQBjK15nF5aCL78foS5J99jYSV9JeQPvj4trEop3wNfFFagr0+7P9fTm0ISPvBEchUUPTmkgFtB0TUlunwB2CWn3nYF43LY558q8Myp2GNs5jDNjeB5MzcFWWzkf+qFPbGPJ8z0R3utB8K8d18Shd4e+rP8zLXfK8DJ1mkvBD2Yy84PgDXBTq4Hwu/0e/IJgc6M52+46Ve2mNYUPEHaiSdPzMfHYdwkfRx9tG/oS9cR9U0/urZ66SE9pz/FYTz62tmLe/Jx1wGhT8a9fSmitdPz8nGtufeNSM/UfyWv+LHr53093RusFe3TL+n35JM5NmNqXr5u9M3+8b60r9OPV2fujpNvT7bQnvZ5Mhd0uvWLFb7u2OIG6YCt/Bmf3+mM8T85RTdn0hdZrfMrNqUPdE+bnvaaj6V+f28fcnzM6SybdC+llM/GWFhx6OownIKSByIdoBzcusbzE0pCOPgn6FdtVkIwWL2tVxuC3gRByvuahLllsAT09EA0CfdXgVBtCDRu3xTpd7LFysZAIJ2ecdk9/x7c2Foy2ezGFyQ7n4CTPbBFJrvyoVOiJGFdha9v+iLzzCTNhcTIkxFECQl+6T6Ye3PnVy4re7EO3v9OVvsEuJ72TJn8QzZM/VfyNFGj/Y1+mVw7p/WTMM7qLEjbsOY7X6cv1vq0p3bznjj5dtr3Zl3QY7cXd/Cc+kHnp+vrYFP1xc87/HzwPXWzH7jv+j616c0Yq73mYxGfdn6pPk7jrXz2BtY+n3efect6llLK/xfGworDcXfQ+mHpB74Odg7YhIClZ6YEgODkBz7JB2NzGBM0PGnMYCb82cR1QuiPfumfex6U+NmhnT+7mxsy2Uz3pCM2IuCrD0+2GF+Jls8Tu7uNpnHSTtiaZ5FM4Gj7NWAsjXEruZ4+zxtB1yn5uE3SU+RDt7owDrifMydP1PjZ128lqbvr5fr4+j/Vk3k4Pu9bmfYZuC8/EdnwVhfW5panPqm5OHlG3ci0x16xz+1+eGIT/Ir2XoQwX64h7ndefKidn5+uEzaazucb0jb8zvye9sfc1Qe226E19XPf9yr/+jmK3vklVrZ6YlPspjZqt7Ipc/NngXa6r7nyDM+qD/cbzTn1YVy1QfzMeiu+lxmrlFI+O2Nh5UGJQzdREZIFiB+iGQg9iBA8Eg8iU+EFHkimYKl79OVkkFwFaQ+WzBewhZ716wk6qQ3tMzjpHjIFScjkaRrLx2G+Ttpn0pNxJz3fE19LBH1lD8b3pEPiiazriGBP95mbPoAxs433pX58fSXpQ5BtpkTB90D6sfbNE0k/Z011T3sTPVIH7nEdsEMmT4jPPxNn5ur+c9MH+D6XeF/0k2NJcv3cnyWvknsr5zStDdfFZGN+R1/Zmf58b0ncdyH3B8L4suVqPgj9a17THpjO6xNu51wD8Pvo7H7h+Loy/1fAlivdGRvbMcfVHBz311V7P2v8LHTbpo8L3+u0d042TX9KHxE+Rq6tjzHdB3zF26zWz9cudXkLPv+VHUsp5TMxFlag4JaJHQFBB2UGDA5s3cvD2YNc4gFiSmgdP6izKFj14UFyCnKCIKTgrfn7s6ekxeeWSbWuIzeBOosmR21ST37XvV0Q86Ce6/seYEfWBnvRvxJBJ5Mnt63bAVmtGdfpB1uTmCjBFZnAr5KKqRiY/DDbTDZ2vVzvaQzWWPNh7r5HvE2iez5H+sFXac8cEt+3Et8/7jvIyn9oh2D7k/4Iv+e6wKRrrjP9Z5tXSNvjBzmnyT6+h9MnV74EqRttnbQ1knvEE36Jr7fIvqY2J9zO017Dp3TffWbC57MqFm5gnCyGU7ArazSdL+A2zPNYaK3SJ3y9J/8F+Qw673x3sqn3P9133Kauq48x+bTw5zMui9N8X8X1ZIxSSvnsLAsrT0r9wPYkZUosOOC5lwFeQTKvg491CsYEFrX1ZBx0PcfwwLIKPis8qVgFcKFAi2TBouvICg9CqwAIauN6+thTYp148nfS62vga4K4LplU4lOvJGk5RvqLk0mcz0f4fSQThd0aZP+r5CULk6md7k1z3OH9It6370GEeawKhx3eB7JKxH0fS1JXT/Ykr+B7GFn5AfZEmAdj+1lxu37gfiBxO6RfTus46T6dCczD2zz1CfCxJr10pueZNuF7d7ffbsEHmVPazIX5rfxM60abxNcp5+ov1F7ZCyeb+j53P5vwmOt6+hi7dXfbrfQ4zfdV3D8Zo5RSPjvLwsoDpCe1SsinQAW6jyhgeBI1JQd+8BM4OIB3oraZvOp6Bhldv0kMEk+obnBdHF3bBcDbIDT15XbhuttrEl+nV4qWp+ALjLtKktIuWWB4O/pgzqeEJJ9dJV+QyXfOB/w+gj4Ov+uevyH368jOD90HkBzDk8Fpjg77Djsxl8mejCVoqwTahWvYhrY5lyT1RHZFe47n84Gpv1dI3XOcE1MReLJF+rj7Q96bCpBJ92nM9JeTT0z4WGkb1/2276ftn0BhQAyZ/Hk6x3Yv7bxgSduyz9I/tRcYf+fXsLMpeJ+03YkXeatzZefT7m8rbvt6ivsnY5RSymdnWViBDkQ/zBVspmQAPFgpkPm16Y1ZJhpPxNG1DOir6zc8fXYVxG76uQ1CU18eGJ/KewZSh3XHT7w4XUnahcQmi51JSLAYZyqysu3Opm57ZFonv49kf54AMSeRfe/snTon7KlVP9iAOdBHJoWT5PPszVVB60L/UxI7+eAO3ytIzudpfyuyj539J16ZR+rm/nTSG6Yx09+AZ73N5LcnfKzdGtzaTe1fmcsTKG7cltMLCy8MM2bJ11cvOtgPu7OLe8TGqcg62c37eSJu09u1cRuteGWdb6Av9csYpZTy2dkWVjqQCUBAoNEh6Ymj44FMB7S+jqwCmB/8T8XRNQ8+sLp+w9NnXRfnpp/bIDT15YHxqbxnIIVTQjLJyi74E8nLqVBgvCzas83Opm57ZJqP30eyv9X6uU9Mzzmup/ado72EeHHDfrwpplxW6878fJyVoJcXtDyXbXakXXI+T/tbkX089fdX5pG6uT+d9IZpTK4l7nOIj3OLj7Vbg1u7qf0rc3kK/udnTZ4B4PaWv3qc4mXEDvbW7iUP+y7HPdnNn38ibtPbtXH9V7yyzjfQl/pljFJK+exsCyt/Aw9+SE5v6YTeBCoIKPDlG0Nxc/DfoD48+ICuT4nqCQ/aN0j3bK9rOTfnNghNfX2twPiUTHQk2IUCiSSFJMTXHNnZRVBI0MfUP8J1JwuNnV0ycZrm4/eRXKPV+qWuq7XFNt4u94sng+gmsKc/J2Fc5oTd/FnJyU9YS+bEPFZFm89xmsfOj0/r4z4teQXfk8hJ72Sy3U4vyDX3MXf3xKT7NCbPepvJb0/4WDkX1/2mb3zmSXuB72idnq6P22Cyke8rfgZ/ZhfLEvrn2VxD34+wsyno3ivrJU5jCJ/ritu+nuJ2ntamlFI+G9vCyhMlDkUd0KcCheRXz3lgVlBL/O04Y76K+shg5YFFbyxXoBtCog2ecJ8CsCcVaSNd3wXS2yA09eV21ty/BVkcINOa+pogO7tM0Kf7jcTHyjGyUHGyWJvm4/eRXKPV+uU8pn2A72ShkW/SvR9PftIO6DL5ubdBniZQ6KTkV5IJpd9DVnve/VWS82G8bPMKWTSv9gf2Rj+9APD9fioCHT8HJP51Mf1h6mvSPf0NeNbbTH57wsea5iLd88XFBHqqL+x4i8eaPDtPeLyZbOR7S2uv/f6WsxL/8P3gY59sqvFz/zzhNIZwf1tx29dT3D+ntSmllM/GtrACBSSSDv18Cph5SOvnKdkDD8anQKe+lQA56iOTC5/DKtGDqTjxQmGXmIOPczs35zYIrfryIH8qUHmW9eTfU9snuA7IlCThB7tChnXA7tiQ5+lzYkpg3W7+xVUy6Tq1m9Yp2+QauR/7nD3xQ7C7Em10QFftLRfv34untClz9eem/emJq8TnyH3swDiszcr/XEeJw77xe/Q17ftsh+Q6M4ds8wq+hyVeNIm0I3MX0xqu9s1kAyfHmfx70n1aE571NpPfnvCxprm47+3OT3Dd5OO3+JmAL96Ab2nv8O8K18H3wmqOrCH7bDq/HLe/r8/Jpu5PJ101BrZ1+5/GEL4mK277esrKPqWU8lk5FlZKEggwTw5IBTsd6qcAdRNUCaI+jwzyup7JBUmUB98pIaJvD0DS0QM3skosMuHMxE3Xc27ObRBa9eUJJHaakkfwdpn0vZWpSEEvJdfYyddQ4rr4Okjow/VhDTOBZZ00DuTaqY2SKe5P80Wmdco2uUaesDE3QTt/7lZ4DnF7Tf472UF+io78nHZAlECt7MRzbs9p7dJOk648ozmzhp7kumg+YuprwvcNMq2dny8Ic6J/QMdpTn4O3dho8kkkk/f079QbJt01X+dG9xM+1mku6Jz+J7xYeOVcyTOUNVmdYcC83B+nuQvXQfZHlxW+jtpLCevufuV75WRT9NJ95kH7CWztfuf2OI0h3N9W3Pb1FPpSvysdSynlM3EsrAgqOhiRXTByMsE4HdYZQAgGjM1hjBC0836yu5d60J/6JoHyAElAdzLg+9y4l0nZFIj92RW3QWjXl88Fe7mezItndB+ZxvE2u3lMEPh9nW7FdUlfuJWpIM+1W0mON9nW7yOTbVaJVtr9FWGOU1J7q2OK78ncH7cyzccT7J2kzfOMwL5+H5nwfYNMa8c8vc1JSNgT7PzULyefTF+YzsZJ98nfbnQ/gZ/qefRDT8Zy/8015ZxRuzxXVn56Q56lCGvB+OiK0MYLKrU5kcU1fa5I+zOmznwkY0b2dWPT3HNuU/5NW6Sf+BwnHxK+Nitu+3oKfalfxtjhbV/x41JK+QgcCyt/s4b4m/gdBB5/7nSoAsE4g98kzMEDlND91aF8kzwSzKa+CXSnpIr7jDGhNruAcRuETn3dJLYK9hMeiG/WLTnZWWPndbf7rS9IpgRWnObDONlmsq3fRybbuO09QUG3TAZdGH/62iFhPru395mEpTB27slMRpnDyccltNv5xmk+6OP+jri9gP79PjKR/az2Bf3d6Mfz0xkA+OVuHSWMgz0n6N/bpt4w6T7Z+1b3EzknJOefY03CXnq1qBJP/BDZFUhO+v9uPwHz8PYrwdcnbmx6q+vJR6b7wuex4ravp7jPTP7reNtX/biUUr41x8IKPMHNwLDCCzICxy0kNARADlYPOMyBALY7nNV2dygzLwKxJ0eMQ1J7Ovh9bnpW43F9lYyBt11xG4Ru+uJ57JVJ4M1cXb+TTVaQXDG++w5zQUeNffNVE3+jXerBmjFPnjklSECbnI/bAj29/8m2fh+ZbON+j3iSyTjM13VBN7XhWbf9jc87FKv05/uG/nzP+j0k+2aO8nG3FcLv9H/yH0HfPh/tM83H/R3J9c81QSayn2nthOvnz0i31cuGhHa5v+STT/YXknrDpPvkB09038F80cf9Y5rX7vy8jQ03MB/6SxtrPNn5Zu8L35v0eYP0nfzltDef2jTHYI5cX+noPjL1K7zfFbd9PcX9c2cr8Lav+nEppXxrrgqr8v2hQHsKhuVLSKaUIJAc7ZLsp1CEeaJGcllKOeOF1XsWgaWUUopoYVVGSNhJQN76Zz3fIxRSXvxQXL2HHSlys99Syh36IsIees+XHaWUUopoYVW+QAl8/xzjdfLLEsKXrNWf9ezgGf8KhtD3K32V8j3iLzv487pSSinla9DCqnwBiQeJfN/qvo2puEL40sTbcwrY6UsWBRP3aEPbfJ4++yWxlD3sH4TzTPuwLyRKKaV8TVpYlfIVIYnL/yj9LcL/JKAFbylnpn3X/7aqlFLK16SFVSm/A3yByj/neyIUVPRRSrlD/50owpff2//jYymllPIqLaxK+R3haxMJHn+ixBv11Z/6cY9CjDfs/UJVSimllPLxaWFVSimllFJKKW/il1/+Azn0p302BaNbAAAAAElFTkSuQmCC";
-            string vbValue4 = "'Welcome, user@example.com'";
-            string outArgDesignTimeValue = "R-tCXHHCf02Oi2KphFNhyQ/ugBWyrkXnUWnpqmfDuLdxA";
-            string outArgDesignTimeValue1 = "PezxMMCMrkql2tW4pyIpCw";
-            string vbDisplayName5 = "Check App State 'Welcome, user@example.com'";
-            string vbValue5 = "Username";
-            string literalDisplayName9 = "Literal<NEmptyFieldMode>";
+            string greetingFuzzySelector = "<webctrl tag='H1' aaname='Welcome, * to System 1.' type='' check:text='Welcome,*to System 1.' />";
+            string greetingImage = "iVBORw0KGgoAAAANSUhEUgAAA1YAAAAlCAYAAABBAniZAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAABRZSURBVHhe7ZzNkSbHrUWfTzJABsgAOcC9HJAB2muvvQygATSABsgFOUHFYfAqru4gf+rrHk6/nnsiENNdlZWZQCITQFWT//dLKaWUUkoppZQ30cKqlFJKKaWUUt5IC6tSSimllFJKeSMtrEoppZRSSinljbSwKqWUUkoppZQ30sKqlFJKKaWUUt5IC6tSSimllFJKeSP/U1j9/e9//+UPf/jDr8LPJ37++ef/tkf++te//nZnjT/zww8//Hb1ffha/ZbPDz4j/9n50L/+9a9f/fxPf/rTf9v+8Y9//LX9Tz/99FurPewB9hfP/PnPf/6fcRGuM8Y///nPX/7973//9tTnI/VenTnY9S9/+cuvdlZb7M811qN8TvB/1tj3GsKeYX/c7rfybdHZ2vUqpXwP/E9h9bTo8UIMIQCe+Mc//vHf9jfF2xPU783cS3EU/Hc+xP7w5D6FRHAH9zNJvBGSyM9YQKSe03mAzbKdSwur94ECHvtzPn9rfvzxx+t9wj79qD7wkWz6reDs0lq1sCqlfA988aeAnjie0Nt2f4bkcwdvIG/bPkX9trAqT7kprNx3J1n5MwnFKwVVymdL0FK/qbDaFbLcK2+HwkT++d4vu55CUZVrzL5jXpLcq7T5aF92P5JNvwWshxdVSAurUsr3wBeF1W3hw8Gpdn6AnpI/JUpfIynSHFpYlafcFFbyXQl7RQnd6q359MWFhOtvf/vbr0nktMdIQNhHUyHHXvsspG6ZgGKbXZt+rXof8LfJvt8C32O7ubD2/me0H+3M/0g2/b1B9+lPnFtYlVK+B74orEjodBDuiiRPGEmA9HZuF+AIhnqGpPG9Ud8trMpTbgorv49QGO3wvYSwR05/LpiwZ3JunyVRc50mvTw5lXy0LxOfgY9SBPjXqpsXCPiCF2K7F4G/N99jYcVZlV+pXFpYlVK+B74orG6LHx2gJIv+O7JKfrwYe5pg3qC+W1iVp7xSWO0ShfyTJvbHW4qCTFg+UhL5Kq4PclNYlffnoxQBjK15nF5aCL78foS5J99jYSV9JeQPvj4trEop3wNfFFagr0+7P9fTm0ISPvBEchUUPTmkgFtB0TUlunwB2CWn3nYF43LY558q8Myp2GNs5jDNjeB5MzcFWWzkf+qFPbGPJ8z0R3utB8K8d18Shd4e+rP8zLXfK8DJ1mkvBD2Yy84PgDXBTq4Hwu/0e/IJgc6M52+46Ve2mNYUPEHaiSdPzMfHYdwkfRx9tG/oS9cR9U0/urZ66SE9pz/FYTz62tmLe/Jx1wGhT8a9fSmitdPz8nGtufeNSM/UfyWv+LHr53093RusFe3TL+n35JM5NmNqXr5u9M3+8b60r9OPV2fujpNvT7bQnvZ5Mhd0uvWLFb7u2OIG6YCt/Bmf3+mM8T85RTdn0hdZrfMrNqUPdE+bnvaaj6V+f28fcnzM6SybdC+llM/GWFhx6OownIKSByIdoBzcusbzE0pCOPgn6FdtVkIwWL2tVxuC3gRByvuahLllsAT09EA0CfdXgVBtCDRu3xTpd7LFysZAIJ2ecdk9/x7c2Foy2ezGFyQ7n4CTPbBFJrvyoVOiJGFdha9v+iLzzCTNhcTIkxFECQl+6T6Ye3PnVy4re7EO3v9OVvsEuJ72TJn8QzZM/VfyNFGj/Y1+mVw7p/WTMM7qLEjbsOY7X6cv1vq0p3bznjj5dtr3Zl3QY7cXd/Cc+kHnp+vrYFP1xc87/HzwPXWzH7jv+j616c0Yq73mYxGfdn6pPk7jrXz2BtY+n3efect6llLK/xfGworDcXfQ+mHpB74Odg7YhIClZ6YEgODkBz7JB2NzGBM0PGnMYCb82cR1QuiPfumfex6U+NmhnT+7mxsy2Uz3pCM2IuCrD0+2GF+Jls8Tu7uNpnHSTtiaZ5FM4Gj7NWAsjXEruZ4+zxtB1yn5uE3SU+RDt7owDrifMydP1PjZ128lqbvr5fr4+j/Vk3k4Pu9bmfYZuC8/EdnwVhfW5panPqm5OHlG3ci0x16xz+1+eGIT/Ir2XoQwX64h7ndefKidn5+uEzaazucb0jb8zvye9sfc1Qe226E19XPf9yr/+jmK3vklVrZ6YlPspjZqt7Ipc/NngXa6r7nyDM+qD/cbzTn1YVy1QfzMeiu+lxmrlFI+O2Nh5UGJQzdREZIFiB+iGQg9iBA8Eg8iU+EFHkimYKl79OVkkFwFaQ+WzBewhZ716wk6qQ3tMzjpHjIFScjkaRrLx2G+Ttpn0pNxJz3fE19LBH1lD8b3pEPiiazriGBP95mbPoAxs433pX58fSXpQ5BtpkTB90D6sfbNE0k/Z011T3sTPVIH7nEdsEMmT4jPPxNn5ur+c9MH+D6XeF/0k2NJcv3cnyWvknsr5zStDdfFZGN+R1/Zmf58b0ncdyH3B8L4suVqPgj9a17THpjO6xNu51wD8Pvo7H7h+Loy/1fAlivdGRvbMcfVHBz311V7P2v8LHTbpo8L3+u0d042TX9KHxE+Rq6tjzHdB3zF26zWz9cudXkLPv+VHUsp5TMxFlag4JaJHQFBB2UGDA5s3cvD2YNc4gFiSmgdP6izKFj14UFyCnKCIKTgrfn7s6ekxeeWSbWuIzeBOosmR21ST37XvV0Q86Ce6/seYEfWBnvRvxJBJ5Mnt63bAVmtGdfpB1uTmCjBFZnAr5KKqRiY/DDbTDZ2vVzvaQzWWPNh7r5HvE2iez5H+sFXac8cEt+3Et8/7jvIyn9oh2D7k/4Iv+e6wKRrrjP9Z5tXSNvjBzmnyT6+h9MnV74EqRttnbQ1knvEE36Jr7fIvqY2J9zO017Dp3TffWbC57MqFm5gnCyGU7ArazSdL+A2zPNYaK3SJ3y9J/8F+Qw673x3sqn3P9133Kauq48x+bTw5zMui9N8X8X1ZIxSSvnsLAsrT0r9wPYkZUosOOC5lwFeQTKvg491CsYEFrX1ZBx0PcfwwLIKPis8qVgFcKFAi2TBouvICg9CqwAIauN6+thTYp148nfS62vga4K4LplU4lOvJGk5RvqLk0mcz0f4fSQThd0aZP+r5CULk6md7k1z3OH9It6370GEeawKhx3eB7JKxH0fS1JXT/Ykr+B7GFn5AfZEmAdj+1lxu37gfiBxO6RfTus46T6dCczD2zz1CfCxJr10pueZNuF7d7ffbsEHmVPazIX5rfxM60abxNcp5+ov1F7ZCyeb+j53P5vwmOt6+hi7dXfbrfQ4zfdV3D8Zo5RSPjvLwsoDpCe1SsinQAW6jyhgeBI1JQd+8BM4OIB3oraZvOp6Bhldv0kMEk+obnBdHF3bBcDbIDT15XbhuttrEl+nV4qWp+ALjLtKktIuWWB4O/pgzqeEJJ9dJV+QyXfOB/w+gj4Ov+uevyH368jOD90HkBzDk8Fpjg77Djsxl8mejCVoqwTahWvYhrY5lyT1RHZFe47n84Gpv1dI3XOcE1MReLJF+rj7Q96bCpBJ92nM9JeTT0z4WGkb1/2276ftn0BhQAyZ/Hk6x3Yv7bxgSduyz9I/tRcYf+fXsLMpeJ+03YkXeatzZefT7m8rbvt6ivsnY5RSymdnWViBDkQ/zBVspmQAPFgpkPm16Y1ZJhpPxNG1DOir6zc8fXYVxG76uQ1CU18eGJ/KewZSh3XHT7w4XUnahcQmi51JSLAYZyqysu3Opm57ZFonv49kf54AMSeRfe/snTon7KlVP9iAOdBHJoWT5PPszVVB60L/UxI7+eAO3ytIzudpfyuyj539J16ZR+rm/nTSG6Yx09+AZ73N5LcnfKzdGtzaTe1fmcsTKG7cltMLCy8MM2bJ11cvOtgPu7OLe8TGqcg62c37eSJu09u1cRuteGWdb6Av9csYpZTy2dkWVjqQCUBAoNEh6Ymj44FMB7S+jqwCmB/8T8XRNQ8+sLp+w9NnXRfnpp/bIDT15YHxqbxnIIVTQjLJyi74E8nLqVBgvCzas83Opm57ZJqP30eyv9X6uU9Mzzmup/ado72EeHHDfrwpplxW6878fJyVoJcXtDyXbXakXXI+T/tbkX089fdX5pG6uT+d9IZpTK4l7nOIj3OLj7Vbg1u7qf0rc3kK/udnTZ4B4PaWv3qc4mXEDvbW7iUP+y7HPdnNn38ibtPbtXH9V7yyzjfQl/pljFJK+exsCyt/Aw9+SE5v6YTeBCoIKPDlG0Nxc/DfoD48+ICuT4nqCQ/aN0j3bK9rOTfnNghNfX2twPiUTHQk2IUCiSSFJMTXHNnZRVBI0MfUP8J1JwuNnV0ycZrm4/eRXKPV+qWuq7XFNt4u94sng+gmsKc/J2Fc5oTd/FnJyU9YS+bEPFZFm89xmsfOj0/r4z4teQXfk8hJ72Sy3U4vyDX3MXf3xKT7NCbPepvJb0/4WDkX1/2mb3zmSXuB72idnq6P22Cyke8rfgZ/ZhfLEvrn2VxD34+wsyno3ivrJU5jCJ/ritu+nuJ2ntamlFI+G9vCyhMlDkUd0KcCheRXz3lgVlBL/O04Y76K+shg5YFFbyxXoBtCog2ecJ8CsCcVaSNd3wXS2yA09eV21ty/BVkcINOa+pogO7tM0Kf7jcTHyjGyUHGyWJvm4/eRXKPV+uU8pn2A72ShkW/SvR9PftIO6DL5ubdBniZQ6KTkV5IJpd9DVnve/VWS82G8bPMKWTSv9gf2Rj+9APD9fioCHT8HJP51Mf1h6mvSPf0NeNbbTH57wsea5iLd88XFBHqqL+x4i8eaPDtPeLyZbOR7S2uv/f6WsxL/8P3gY59sqvFz/zzhNIZwf1tx29dT3D+ntSmllM/GtrACBSSSDv18Cph5SOvnKdkDD8anQKe+lQA56iOTC5/DKtGDqTjxQmGXmIOPczs35zYIrfryIH8qUHmW9eTfU9snuA7IlCThB7tChnXA7tiQ5+lzYkpg3W7+xVUy6Tq1m9Yp2+QauR/7nD3xQ7C7Em10QFftLRfv34untClz9eem/emJq8TnyH3swDiszcr/XEeJw77xe/Q17ftsh+Q6M4ds8wq+hyVeNIm0I3MX0xqu9s1kAyfHmfx70n1aE571NpPfnvCxprm47+3OT3Dd5OO3+JmAL96Ab2nv8O8K18H3wmqOrCH7bDq/HLe/r8/Jpu5PJ101BrZ1+5/GEL4mK277esrKPqWU8lk5FlZKEggwTw5IBTsd6qcAdRNUCaI+jwzyup7JBUmUB98pIaJvD0DS0QM3skosMuHMxE3Xc27ObRBa9eUJJHaakkfwdpn0vZWpSEEvJdfYyddQ4rr4Okjow/VhDTOBZZ00DuTaqY2SKe5P80Wmdco2uUaesDE3QTt/7lZ4DnF7Tf472UF+io78nHZAlECt7MRzbs9p7dJOk648ozmzhp7kumg+YuprwvcNMq2dny8Ic6J/QMdpTn4O3dho8kkkk/f079QbJt01X+dG9xM+1mku6Jz+J7xYeOVcyTOUNVmdYcC83B+nuQvXQfZHlxW+jtpLCevufuV75WRT9NJ95kH7CWztfuf2OI0h3N9W3Pb1FPpSvysdSynlM3EsrAgqOhiRXTByMsE4HdYZQAgGjM1hjBC0836yu5d60J/6JoHyAElAdzLg+9y4l0nZFIj92RW3QWjXl88Fe7mezItndB+ZxvE2u3lMEPh9nW7FdUlfuJWpIM+1W0mON9nW7yOTbVaJVtr9FWGOU1J7q2OK78ncH7cyzccT7J2kzfOMwL5+H5nwfYNMa8c8vc1JSNgT7PzULyefTF+YzsZJ98nfbnQ/gZ/qefRDT8Zy/8015ZxRuzxXVn56Q56lCGvB+OiK0MYLKrU5kcU1fa5I+zOmznwkY0b2dWPT3HNuU/5NW6Sf+BwnHxK+Nitu+3oKfalfxtjhbV/x41JK+QgcCyt/s4b4m/gdBB5/7nSoAsE4g98kzMEDlND91aF8kzwSzKa+CXSnpIr7jDGhNruAcRuETn3dJLYK9hMeiG/WLTnZWWPndbf7rS9IpgRWnObDONlmsq3fRybbuO09QUG3TAZdGH/62iFhPru395mEpTB27slMRpnDyccltNv5xmk+6OP+jri9gP79PjKR/az2Bf3d6Mfz0xkA+OVuHSWMgz0n6N/bpt4w6T7Z+1b3EzknJOefY03CXnq1qBJP/BDZFUhO+v9uPwHz8PYrwdcnbmx6q+vJR6b7wuex4ravp7jPTP7reNtX/biUUr41x8IKPMHNwLDCCzICxy0kNARADlYPOMyBALY7nNV2dygzLwKxJ0eMQ1J7Ovh9bnpW43F9lYyBt11xG4Ru+uJ57JVJ4M1cXb+TTVaQXDG++w5zQUeNffNVE3+jXerBmjFPnjklSECbnI/bAj29/8m2fh+ZbON+j3iSyTjM13VBN7XhWbf9jc87FKv05/uG/nzP+j0k+2aO8nG3FcLv9H/yH0HfPh/tM83H/R3J9c81QSayn2nthOvnz0i31cuGhHa5v+STT/YXknrDpPvkB09038F80cf9Y5rX7vy8jQ03MB/6SxtrPNn5Zu8L35v0eYP0nfzltDef2jTHYI5cX+noPjL1K7zfFbd9PcX9c2cr8Lav+nEppXxrrgqr8v2hQHsKhuVLSKaUIJAc7ZLsp1CEeaJGcllKOeOF1XsWgaWUUopoYVVGSNhJQN76Zz3fIxRSXvxQXL2HHSlys99Syh36IsIees+XHaWUUopoYVW+QAl8/xzjdfLLEsKXrNWf9ezgGf8KhtD3K32V8j3iLzv487pSSinla9DCqnwBiQeJfN/qvo2puEL40sTbcwrY6UsWBRP3aEPbfJ4++yWxlD3sH4TzTPuwLyRKKaV8TVpYlfIVIYnL/yj9LcL/JKAFbylnpn3X/7aqlFLK16SFVSm/A3yByj/neyIUVPRRSrlD/50owpff2//jYymllPIqLaxK+R3haxMJHn+ixBv11Z/6cY9CjDfs/UJVSimllPLxaWFVSimllFJKKW/il1/+Azn0p302BaNbAAAAAElFTkSuQmCC";
+            string greetingFriendlyName = "'Welcome, user@example.com'";
+            string greetingReference = "R-tCXHHCf02Oi2KphFNhyQ/ugBWyrkXnUWnpqmfDuLdxA";
+            string greetingContentHash = "PezxMMCMrkql2tW4pyIpCw";
+            string checkAlreadyLoggedInDisplayName = "Check App State 'Welcome, user@example.com'";
+            string userNameExpression = "Username";
+            string emptyFieldModeLiteralDisplayName = "Literal<NEmptyFieldMode>";
             UiPath.UIAutomationNext.TargetAnchorable targetAnchorable2 = new UiPath.UIAutomationNext.TargetAnchorable();
             UiPath.UIAutomationNext.Target target1 = new UiPath.UIAutomationNext.Target();
             // Anchor for the email box. The label's position helps pick the right input when
             // several inputs match the selector.
-            string literalValue10 = "<webctrl idx='1' tag='LABEL' />";
-            string literalValue11 = "<webctrl type='' tag='LABEL' aaname='Email:' check:text='Email:' />";
-            string literalValue12 = "iVBORw0KGgoAAAANSUhEUgAAACgAAAAVCAYAAAA0GqweAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAEFSURBVEhL7ZKNDYMgEIXdyTFcwzHcwikcwzFco00T/4DeQ89ekSa1NIUmvuSFA87HJ5qZxHUChuoEDNV/ARZFYfI837lpmrUjXDgDhqqqsvld19m5TztAfvgX+iogbhFhHMp1WZbbvG3btfv5a8hMeYYLiBp5UocBOYDD67q2c3ePa0Bjj3+TYEA0uYYYkA9yw30vJ/P4RWSfm+HT4Rt8B5D3AMU3mBQg1t1PnBSgrOVtQr49zkD90T+I8COA3AvjQIzoh4IAU9RLQK21MOZxvAOktYepIzakBaRxs6JVtY6ziu9sgVo8kUcq4IHcz/GdgXKiKxtnYxduozbXQVlf4D6mlbkDj9rLzxAIc+sAAAAASUVORK5CYII=";
-            string outArgDesignTimeValue2 = "'Email:'";
-            string informativeScreenshot1 = "f4bd177aa92c0a9f5db0d3f21c2c896e.png";
+            string userNameLabelSelector = "<webctrl idx='1' tag='LABEL' />";
+            string userNameLabelFuzzySelector = "<webctrl type='' tag='LABEL' aaname='Email:' check:text='Email:' />";
+            string userNameLabelImage = "iVBORw0KGgoAAAANSUhEUgAAACgAAAAVCAYAAAA0GqweAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAEFSURBVEhL7ZKNDYMgEIXdyTFcwzHcwikcwzFco00T/4DeQ89ekSa1NIUmvuSFA87HJ5qZxHUChuoEDNV/ARZFYfI837lpmrUjXDgDhqqqsvld19m5TztAfvgX+iogbhFhHMp1WZbbvG3btfv5a8hMeYYLiBp5UocBOYDD67q2c3ePa0Bjj3+TYEA0uYYYkA9yw30vJ/P4RWSfm+HT4Rt8B5D3AMU3mBQg1t1PnBSgrOVtQr49zkD90T+I8COA3AvjQIzoh4IAU9RLQK21MOZxvAOktYepIzakBaRxs6JVtY6ziu9sgVo8kUcq4IHcz/GdgXKiKxtnYxduozbXQVlf4D6mlbkDj9rLzxAIc+sAAAAASUVORK5CYII=";
+            string userNameLabelFriendlyName = "'Email:'";
+            string userNameInputScreenshot = "f4bd177aa92c0a9f5db0d3f21c2c896e.png";
             // Login page scope, shared by the email, password and button targets. If the page
             // title changes, all three stop resolving.
-            string literalValue13 = "<html title='ACME System 1 - Log In' />";
-            string browserURL1 = "https://acme-test.uipath.com/login";
-            string guid1 = "f97b8999-ce00-44e6-9625-b08f3008364f";
-            string literalValue14 = "<webctrl tag='INPUT' type='email' />";
-            string literalValue15 = "<webctrl tag='INPUT' type='email' aaname='Email:' />";
-            string literalValue16 = "iVBORw0KGgoAAAANSUhEUgAAAaAAAAAhCAYAAACfrX+QAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAALgSURBVHhe7d3JattQFIdxPW237Tbb9hnyGu2mDc0mpXTKphQKLRkcZ3Q8yBotydbVlU7PvRk2hULAqjbfDz4SQvZ/jqLgoLGdbLTSdJJtWokqK2FhZa5NV43c5o1MiYiIntDMp1uyutuUWLcl142pTCu1FWlakaBuOinqVuJ1KzP9xau0kXFk5HRZy4l2HBoiIqIn5jbEyEg710250W1Z6BAlujXu4Kn18AlKNz5VK7dZI98nG3l5EMmLtwt59mZORES0lXa/pXJwVvmrKNURqvT4CVI9iaZ6+RxerWVnP5R3v2KZx5lkGRER0Xba+53Icz1uvl6s/SW0qnWA3N98rlMju4epvP6ZiDFG2rYlIiLaWtZa+TjK/RO2Sd74R3HBorQyjo3/YVpsBACAPhQb6x/HXSZGlnr8BDM9hU6Xxv/QXT8AAPSh6zq/Ne7oCfX4Cdyr1u5tBQYIANCnhwEa6QAtioYBAgD8H48DFBmZ6/YEtysrRwwQAKBnDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEH8PUM4AAQD69zBAZ1Eji8J/IqqVk5CP5AYA9OtxgGIdIPeR3HMdoNMlAwQA6NfDAJ3rAIXuI7nDspVxxAABAPpV1q3fmsvESOQuoKhq5Tpt5NVBJJ/Gxf2vAQCwXT8ma781k6yRpNIBytZWZnkjny/WsrO/lC8XlT+TiIiItpG7fI4Wtd+Y9yelfwEh37QSlKaVZN3KNLfy4azy6+ROJCIiom3ltmXvuBT33kGqm1M1OkC17aTQJUrWncx1la71NBrHxr+nfRzW97nvjX9bjoiI6N/V/qt7wW0U1XKeGLnRbXEb4w4edxHVVgeo0QHaNHcnUqZDFFXWv53g/klomrssERHRk5rppTPTwXGP25allVi3xT12c0/djO6ObTv5A10qnPMMFZ2rAAAAAElFTkSuQmCC";
-            string outArgDesignTimeValue3 = "'INPUT  email'";
-            string outArgDesignTimeValue4 = "R-tCXHHCf02Oi2KphFNhyQ/7rHELOvlQUOpOJYb1PWFnQ";
-            string outArgDesignTimeValue5 = "T6u3Z55uoEOGHcqbVJnazg";
-            string vbDisplayName6 = "Type Into 'Email'";
-            string vbValue6 = "Password";
+            string loginPageScopeSelector = "<html title='ACME System 1 - Log In' />";
+            string loginPageUrl = "https://acme-test.uipath.com/login";
+            string userNameTargetGuid = "f97b8999-ce00-44e6-9625-b08f3008364f";
+            string userNameInputSelector = "<webctrl tag='INPUT' type='email' />";
+            string userNameInputFuzzySelector = "<webctrl tag='INPUT' type='email' aaname='Email:' />";
+            string userNameInputImage = "iVBORw0KGgoAAAANSUhEUgAAAaAAAAAhCAYAAACfrX+QAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAALgSURBVHhe7d3JattQFIdxPW237Tbb9hnyGu2mDc0mpXTKphQKLRkcZ3Q8yBotydbVlU7PvRk2hULAqjbfDz4SQvZ/jqLgoLGdbLTSdJJtWokqK2FhZa5NV43c5o1MiYiIntDMp1uyutuUWLcl142pTCu1FWlakaBuOinqVuJ1KzP9xau0kXFk5HRZy4l2HBoiIqIn5jbEyEg710250W1Z6BAlujXu4Kn18AlKNz5VK7dZI98nG3l5EMmLtwt59mZORES0lXa/pXJwVvmrKNURqvT4CVI9iaZ6+RxerWVnP5R3v2KZx5lkGRER0Xba+53Icz1uvl6s/SW0qnWA3N98rlMju4epvP6ZiDFG2rYlIiLaWtZa+TjK/RO2Sd74R3HBorQyjo3/YVpsBACAPhQb6x/HXSZGlnr8BDM9hU6Xxv/QXT8AAPSh6zq/Ne7oCfX4Cdyr1u5tBQYIANCnhwEa6QAtioYBAgD8H48DFBmZ6/YEtysrRwwQAKBnDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEAwQAGAQDBAAYBAMEABgEH8PUM4AAQD69zBAZ1Eji8J/IqqVk5CP5AYA9OtxgGIdIPeR3HMdoNMlAwQA6NfDAJ3rAIXuI7nDspVxxAABAPpV1q3fmsvESOQuoKhq5Tpt5NVBJJ/Gxf2vAQCwXT8ma781k6yRpNIBytZWZnkjny/WsrO/lC8XlT+TiIiItpG7fI4Wtd+Y9yelfwEh37QSlKaVZN3KNLfy4azy6+ROJCIiom3ltmXvuBT33kGqm1M1OkC17aTQJUrWncx1la71NBrHxr+nfRzW97nvjX9bjoiI6N/V/qt7wW0U1XKeGLnRbXEb4w4edxHVVgeo0QHaNHcnUqZDFFXWv53g/klomrssERHRk5rppTPTwXGP25allVi3xT12c0/djO6ObTv5A10qnPMMFZ2rAAAAAElFTkSuQmCC";
+            string userNameInputFriendlyName = "'INPUT  email'";
+            string userNameInputReference = "R-tCXHHCf02Oi2KphFNhyQ/7rHELOvlQUOpOJYb1PWFnQ";
+            string userNameInputContentHash = "T6u3Z55uoEOGHcqbVJnazg";
+            string typeUserNameDisplayName = "Type Into 'Email'";
+            string passwordExpression = "Password";
             UiPath.UIAutomationNext.TargetAnchorable targetAnchorable3 = new UiPath.UIAutomationNext.TargetAnchorable();
             UiPath.UIAutomationNext.Target target2 = new UiPath.UIAutomationNext.Target();
-            string literalValue17 = "<webctrl aaname='Password:' tag='LABEL' />";
-            string literalValue18 = "<webctrl aaname='Password:' tag='LABEL' type='' check:text='Password:' />";
-            string literalValue19 = "iVBORw0KGgoAAAANSUhEUgAAAEAAAAAVCAYAAAD2KuiaAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAFsSURBVFhH7ZSLicMwEESvJ5fhNlyGu3AVLsNluBodz+jBRImJuXBwhzywbFbaz+xEyVfpHLcA1XeLW4Dqu8UtQPUHxnEswzA82DzP9fb/YV3XYwf8GZ4EwMSyLG8b/GV8LMC+7w+vQEG0bduOc5CvZ5qmelqOnKyRDPnmmeMc48y1Hg5Cvt7DNznSD28fY/LEZQEkZTF5LuBQ7lrVMw/PHZAMsN7Z2S85yUEROCfmHCRf4LwfCyARGwDPMHNtjElGtLlCociXKAY5YsyFcz7n9sJzL7Jnxlnf4u2foGpLJof7WeXTVDkFw1hAEHufYhu/WkCxQHIA9vhIgGyYaJ/PWa4Ec1GQIknIXKx9CcSK3grg3JaDC/+KAKmuxMyVuOAzgrm0v8mWoD2tNU4Oycm55IG8A+08eSlA+yWCywIAirV2aeq8yx6S1iQPJEwvYK4LiLP6V3wV2T74ywL0iFuA6rvFLUD13aJzAUr5BkvY184Izvz9AAAAAElFTkSuQmCC";
-            string outArgDesignTimeValue6 = "'Password:'";
-            string informativeScreenshot2 = "8024e842ac2c9ba6705bab4aeb875f19.png";
-            string guid2 = "d0a6cf89-296d-48ad-a3e3-5d27f0a26fb1";
-            string literalValue20 = "<webctrl tag='INPUT' type='password' />";
-            string literalValue21 = "<webctrl tag='INPUT' type='password' aaname='Password:' />";
-            string literalValue22 = "iVBORw0KGgoAAAANSUhEUgAAAaAAAAAhCAYAAACfrX+QAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAFBSURBVHhe7dgxisJQFIbR2f/aBCFFKhstBDEYDFhoxDu8NyaMYBm9zTnwQ5INfNz8BAAkECAAUrwEaBiGaNs21ut1rFYrMzOzRbbZbKLrumdt/swB6vs+mqaJ7XZbn8/ns5mZ2SLb7Xb1uCl9mcwBKnUq8bndbnG/383MzBbbOI6x3+9rhCZzgMrHy+XyfAOAZV2v1/o7bjIHqHws1w8AfMLj8RAgAL5PgABIIUAApBAgAFIIEAApBAiAFAIEQAoBAiCFAAGQQoAASCFAAKQQIABSCBAAKQQIgBQCBEAKAQIghQABkEKAAEghQACkECAAUggQACnGcXwfoLZt43A4PN8AYFmn06m2ZjIHqO/7aJomjsdjPZPMzMyWWLl8hmGojfl/6MwBKrquq3UqJ5KZmdlSe/eX7SVAAPAtAgRAgohf8WVTyuk2SToAAAAASUVORK5CYII=";
-            string vbDisplayName7 = "'INPUT  password'";
-            string outArgDesignTimeValue7 = "R-tCXHHCf02Oi2KphFNhyQ/QjagtMcFuUqQCxcI7O95RA";
-            string outArgDesignTimeValue8 = "-kDsoKYmpEuhjI2nfNStMA";
-            string vbDisplayName8 = "Type Into 'Password'";
-            string literalDisplayName23 = "Literal<NKeyModifiers>";
-            string literalDisplayName24 = "Literal<NClickType>";
-            string literalDisplayName25 = "Literal<NMouseButton>";
+            string passwordLabelSelector = "<webctrl aaname='Password:' tag='LABEL' />";
+            string passwordLabelFuzzySelector = "<webctrl aaname='Password:' tag='LABEL' type='' check:text='Password:' />";
+            string passwordLabelImage = "iVBORw0KGgoAAAANSUhEUgAAAEAAAAAVCAYAAAD2KuiaAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAFsSURBVFhH7ZSLicMwEESvJ5fhNlyGu3AVLsNluBodz+jBRImJuXBwhzywbFbaz+xEyVfpHLcA1XeLW4Dqu8UtQPUHxnEswzA82DzP9fb/YV3XYwf8GZ4EwMSyLG8b/GV8LMC+7w+vQEG0bduOc5CvZ5qmelqOnKyRDPnmmeMc48y1Hg5Cvt7DNznSD28fY/LEZQEkZTF5LuBQ7lrVMw/PHZAMsN7Z2S85yUEROCfmHCRf4LwfCyARGwDPMHNtjElGtLlCociXKAY5YsyFcz7n9sJzL7Jnxlnf4u2foGpLJof7WeXTVDkFw1hAEHufYhu/WkCxQHIA9vhIgGyYaJ/PWa4Ec1GQIknIXKx9CcSK3grg3JaDC/+KAKmuxMyVuOAzgrm0v8mWoD2tNU4Oycm55IG8A+08eSlA+yWCywIAirV2aeq8yx6S1iQPJEwvYK4LiLP6V3wV2T74ywL0iFuA6rvFLUD13aJzAUr5BkvY184Izvz9AAAAAElFTkSuQmCC";
+            string passwordLabelFriendlyName = "'Password:'";
+            string passwordInputScreenshot = "8024e842ac2c9ba6705bab4aeb875f19.png";
+            string passwordTargetGuid = "d0a6cf89-296d-48ad-a3e3-5d27f0a26fb1";
+            string passwordInputSelector = "<webctrl tag='INPUT' type='password' />";
+            string passwordInputFuzzySelector = "<webctrl tag='INPUT' type='password' aaname='Password:' />";
+            string passwordInputImage = "iVBORw0KGgoAAAANSUhEUgAAAaAAAAAhCAYAAACfrX+QAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAFBSURBVHhe7dgxisJQFIbR2f/aBCFFKhstBDEYDFhoxDu8NyaMYBm9zTnwQ5INfNz8BAAkECAAUrwEaBiGaNs21ut1rFYrMzOzRbbZbKLrumdt/swB6vs+mqaJ7XZbn8/ns5mZ2SLb7Xb1uCl9mcwBKnUq8bndbnG/383MzBbbOI6x3+9rhCZzgMrHy+XyfAOAZV2v1/o7bjIHqHws1w8AfMLj8RAgAL5PgABIIUAApBAgAFIIEAApBAiAFAIEQAoBAiCFAAGQQoAASCFAAKQQIABSCBAAKQQIgBQCBEAKAQIghQABkEKAAEghQACkECAAUggQACnGcXwfoLZt43A4PN8AYFmn06m2ZjIHqO/7aJomjsdjPZPMzMyWWLl8hmGojfl/6MwBKrquq3UqJ5KZmdlSe/eX7SVAAPAtAgRAgohf8WVTyuk2SToAAAAASUVORK5CYII=";
+            string passwordInputFriendlyName = "'INPUT  password'";
+            string passwordInputReference = "R-tCXHHCf02Oi2KphFNhyQ/QjagtMcFuUqQCxcI7O95RA";
+            string passwordInputContentHash = "-kDsoKYmpEuhjI2nfNStMA";
+            string typePasswordDisplayName = "Type Into 'Password'";
+            string keyModifiersLiteralDisplayName = "Literal<NKeyModifiers>";
+            string clickTypeLiteralDisplayName = "Literal<NClickType>";
+            string mouseButtonLiteralDisplayName = "Literal<NMouseButton>";
             UiPath.UIAutomationNext.TargetAnchorable targetAnchorable4 = new UiPath.UIAutomationNext.TargetAnchorable();
-            string informativeScreenshot3 = "d8b2cb927528243e74d9b8011b9ecd54.png";
-            string guid3 = "f3878cbe-30bd-4bdf-acae-b120a3930bbd";
-            string literalValue26 = "<webctrl tag='BUTTON' type='submit' />";
-            string literalValue27 = "<webctrl tag='BUTTON' type='submit' aaname='Login' check:text='Login' />";
-            string literalValue28 = "iVBORw0KGgoAAAANSUhEUgAAADcAAAAhCAYAAAB9VDPAAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAGaSURBVFhH7Zg/S8NAGMb9RG1jRfwAfhQnwT/FWKmD6OzmpotLLaYiWkWdRUQFXVS6100QdOni8nrPNW+4hJMa2mDecA885HJ3b/r88qbLTVCB5eCkKga3c/FKM/Uj8pZbVFpoivLsRoe2gseQZKAIbrP9ROWlFnn+CVUbl1RdvxJl5C4tHqgGvYREBhzIK/6xtVCKvdVTKitAVgRXUV2T2LGYVX58oqwIDpPWAmF2cFLt4KTawQ3zV/+bgruedS2tt8+7OoNtLa1zBzdOZw6HeVbvox9bYz2/feorumZ2DvO8BuF3zPphzhRubu9ePw+Bed91912POTjGmON9STgIz8E9lOYLyRQOoc1uYQ+/fYihzfsknFmPMb+cvzhTuGS4QsEVunO2/xwCY4wrj1HL+3IJlxSH4OCQGRRmAQLKJdyoNoHG6X+DS3YbgLZ9ozgXncvKDk6qHZxI/3b6Ne239bmftUiIvXqHplaCkMiAw0mtPnGWCKg6Nrl2pvPP796ERAYc1Gg+kFc71K2VZuSu7d+GJAPF4Ioloh+QtqUfZsMweAAAAABJRU5ErkJggg==";
-            string vbDisplayName9 = "'Login'";
-            string outArgDesignTimeValue9 = "R-tCXHHCf02Oi2KphFNhyQ/5DoMuOAUXkaNDuQpuwz5gw";
-            string outArgDesignTimeValue10 = "V44kf0eeXE2SHUxdiWfcRA";
-            string vbDisplayName10 = "Click - Login";
-            string literalValue29 = "\"Logged in successfully\"";
-            string vbDisplayName11 = "Target appears - Login successfully";
-            string literalValue30 = "\"Could not log in successfully\"";
-            string vBExp1 = "new System.Exception(\"Could not log in successfully\")";
-            string vbDisplayName12 = "Throw - SE: Could not log in successfully";
-            string vbDisplayName13 = "Target does not appear - Could not login successfully";
+            string loginButtonScreenshot = "d8b2cb927528243e74d9b8011b9ecd54.png";
+            string loginButtonTargetGuid = "f3878cbe-30bd-4bdf-acae-b120a3930bbd";
+            string loginButtonSelector = "<webctrl tag='BUTTON' type='submit' />";
+            string loginButtonFuzzySelector = "<webctrl tag='BUTTON' type='submit' aaname='Login' check:text='Login' />";
+            string loginButtonImage = "iVBORw0KGgoAAAANSUhEUgAAADcAAAAhCAYAAAB9VDPAAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAGaSURBVFhH7Zg/S8NAGMb9RG1jRfwAfhQnwT/FWKmD6OzmpotLLaYiWkWdRUQFXVS6100QdOni8nrPNW+4hJMa2mDecA885HJ3b/r88qbLTVCB5eCkKga3c/FKM/Uj8pZbVFpoivLsRoe2gseQZKAIbrP9ROWlFnn+CVUbl1RdvxJl5C4tHqgGvYREBhzIK/6xtVCKvdVTKitAVgRXUV2T2LGYVX58oqwIDpPWAmF2cFLt4KTawQ3zV/+bgruedS2tt8+7OoNtLa1zBzdOZw6HeVbvox9bYz2/feorumZ2DvO8BuF3zPphzhRubu9ePw+Bed91912POTjGmON9STgIz8E9lOYLyRQOoc1uYQ+/fYihzfsknFmPMb+cvzhTuGS4QsEVunO2/xwCY4wrj1HL+3IJlxSH4OCQGRRmAQLKJdyoNoHG6X+DS3YbgLZ9ozgXncvKDk6qHZxI/3b6Ne239bmftUiIvXqHplaCkMiAw0mtPnGWCKg6Nrl2pvPP796ERAYc1Gg+kFc71K2VZuSu7d+GJAPF4Ioloh+QtqUfZsMweAAAAABJRU5ErkJggg==";
+            string loginButtonFriendlyName = "'Login'";
+            string loginButtonReference = "R-tCXHHCf02Oi2KphFNhyQ/5DoMuOAUXkaNDuQpuwz5gw";
+            string loginButtonContentHash = "V44kf0eeXE2SHUxdiWfcRA";
+            string clickLoginDisplayName = "Click - Login";
+            string loggedInMessage = "\"Logged in successfully\"";
+            string loginSucceededBranchDisplayName = "Target appears - Login successfully";
+            string loginFailedMessage = "\"Could not log in successfully\"";
+            string loginFailedExceptionExpression = "new System.Exception(\"Could not log in successfully\")";
+            string throwLoginFailedDisplayName = "Throw - SE: Could not log in successfully";
+            string loginFailedBranchDisplayName = "Target does not appear - Could not login successfully";
             UiPath.UIAutomationNext.TargetAnchorable targetAnchorable5 = new UiPath.UIAutomationNext.TargetAnchorable();
-            string guid4 = "7bca78aa-2888-4aeb-b67a-f7ea0238ae86";
-            string vbDisplayName14 = "Check App State - Login successful";
-            string vbDisplayName15 = "Do - Login";
+            string loginSucceededTargetGuid = "7bca78aa-2888-4aeb-b67a-f7ea0238ae86";
+            string checkLoginSucceededDisplayName = "Check App State - Login successful";
+            string browserBodyDisplayName = "Do - Login";
             string scopeGuid = "8114e9f5-6fd0-4df9-a2a9-8f39c79bdb86";
-            string vbDisplayName16 = "Use Application/Browser - Login";
-            string literalValue31 = "\"End logging into ACME\"";
-            string vbDisplayName17 = "Login";
+            string useBrowserDisplayName = "Use Application/Browser - Login";
+            string endMessage = "\"End logging into ACME\"";
+            string mainSequenceDisplayName = "Login";
             // The card's body takes one delegate argument. It is named, not bound, because nothing
             // inside reads session data.
-            delegateInArg.Name = delegateArgName;
+            delegateInArg.Name = sessionDataArgumentName;
             activityActionTyped.Argument = delegateInArg;
-            activityActionTyped.DisplayName = activityActionTypedDisplayName;
+            activityActionTyped.DisplayName = browserActionDisplayName;
             // Targets 1 and 5 both find the dashboard greeting and use the same selectors, image,
             // reference and content hash. Edit them together, or the logout check and the success
             // check will disagree about what "logged in" means.
             targetAnchorable1.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
             targetAnchorable1.IsResponsive = false;
-            targetAnchorable1.InformativeScreenshot = informativeScreenshot;
+            targetAnchorable1.InformativeScreenshot = greetingScreenshot;
             targetAnchorable1.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue5,
+                Value = dashboardScopeSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable1.BrowserURL = browserURL;
+            targetAnchorable1.BrowserURL = dashboardUrl;
             // Resolution is relative to the scope selector. A matching element in another window
             // or page does not count.
             targetAnchorable1.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
@@ -356,21 +356,21 @@ namespace UiPath_VelriRen
             // positioning hint, not a size constraint.
             targetAnchorable1.DesignTimeScaleFactor = 0;
             targetAnchorable1.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable1.Guid = guid;
+            targetAnchorable1.Guid = alreadyLoggedInTargetGuid;
             targetAnchorable1.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue6,
+                Value = greetingSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             targetAnchorable1.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue7,
+                Value = greetingFuzzySelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -384,7 +384,7 @@ namespace UiPath_VelriRen
             // matching at line 313 is stricter at 0.8.
             targetAnchorable1.FuzzyAccuracy = 0.5;
             targetAnchorable1.FuzzyMatches = 100;
-            targetAnchorable1.ImageBase64 = literalValue8;
+            targetAnchorable1.ImageBase64 = greetingImage;
             // Rectangle is x, y, width, height in pixels: it starts at 533,196 and spans 850 × 33.
             // It serves only as a positioning hint for the recorded element.
             targetAnchorable1.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("533, 196, 850, 33")));
@@ -394,25 +394,25 @@ namespace UiPath_VelriRen
             targetAnchorable1.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
             // Display name only. It holds a recorded address, but matching goes through the
             // selectors, not this text.
-            targetAnchorable1.FriendlyName = vbValue4;
+            targetAnchorable1.FriendlyName = greetingFriendlyName;
             // Reference and ContentHash tie this target to a stored descriptor. Targets 1 and 5
             // reuse the same pair, so they resolve to the same recorded element.
-            targetAnchorable1.Reference = outArgDesignTimeValue;
-            targetAnchorable1.ContentHash = outArgDesignTimeValue1;
+            targetAnchorable1.Reference = greetingReference;
+            targetAnchorable1.ContentHash = greetingContentHash;
             target1.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue10,
+                Value = userNameLabelSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             target1.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue11,
+                Value = userNameLabelFuzzySelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -424,13 +424,13 @@ namespace UiPath_VelriRen
             target1.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
             target1.FuzzyAccuracy = 0.5;
             target1.FuzzyMatches = 100;
-            target1.ImageBase64 = literalValue12;
+            target1.ImageBase64 = userNameLabelImage;
             target1.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 231, 36, 17")));
             target1.IsNativeTextCaseSensitive = false;
             target1.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Label;
             target1.Accuracy = 0.8;
             target1.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            target1.FriendlyName = outArgDesignTimeValue2;
+            target1.FriendlyName = userNameLabelFriendlyName;
             // The email box is located next to its "Email:" label, so a second email-typed input
             // elsewhere on the page is less likely to be chosen.
             targetAnchorable2.Anchors = new System.Collections.Generic.List<UiPath.UIAutomationNext.Contracts.ITarget>()
@@ -439,36 +439,36 @@ namespace UiPath_VelriRen
             };
             targetAnchorable2.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
             targetAnchorable2.IsResponsive = false;
-            targetAnchorable2.InformativeScreenshot = informativeScreenshot1;
+            targetAnchorable2.InformativeScreenshot = userNameInputScreenshot;
             targetAnchorable2.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue13,
+                Value = loginPageScopeSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable2.BrowserURL = browserURL1;
+            targetAnchorable2.BrowserURL = loginPageUrl;
             targetAnchorable2.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
             targetAnchorable2.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
             targetAnchorable2.DesignTimeScaleFactor = 0;
             targetAnchorable2.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable2.Guid = guid1;
+            targetAnchorable2.Guid = userNameTargetGuid;
             targetAnchorable2.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue14,
+                Value = userNameInputSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             targetAnchorable2.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue15,
+                Value = userNameInputFuzzySelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -478,29 +478,29 @@ namespace UiPath_VelriRen
             targetAnchorable2.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
             targetAnchorable2.FuzzyAccuracy = 0.5;
             targetAnchorable2.FuzzyMatches = 100;
-            targetAnchorable2.ImageBase64 = literalValue16;
+            targetAnchorable2.ImageBase64 = userNameInputImage;
             targetAnchorable2.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 252, 412, 29")));
             targetAnchorable2.IsNativeTextCaseSensitive = false;
             targetAnchorable2.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.InputBox;
             targetAnchorable2.Accuracy = 0.8;
             targetAnchorable2.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable2.FriendlyName = outArgDesignTimeValue3;
-            targetAnchorable2.Reference = outArgDesignTimeValue4;
-            targetAnchorable2.ContentHash = outArgDesignTimeValue5;
+            targetAnchorable2.FriendlyName = userNameInputFriendlyName;
+            targetAnchorable2.Reference = userNameInputReference;
+            targetAnchorable2.ContentHash = userNameInputContentHash;
             target2.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue17,
+                Value = passwordLabelSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             target2.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue18,
+                Value = passwordLabelFuzzySelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -510,13 +510,13 @@ namespace UiPath_VelriRen
             target2.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
             target2.FuzzyAccuracy = 0.5;
             target2.FuzzyMatches = 100;
-            target2.ImageBase64 = literalValue19;
+            target2.ImageBase64 = passwordLabelImage;
             target2.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 294, 60, 17")));
             target2.IsNativeTextCaseSensitive = false;
             target2.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Label;
             target2.Accuracy = 0.8;
             target2.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            target2.FriendlyName = outArgDesignTimeValue6;
+            target2.FriendlyName = passwordLabelFriendlyName;
             // The password box is anchored to its own label in the same way the email box is
             // anchored.
             targetAnchorable3.Anchors = new System.Collections.Generic.List<UiPath.UIAutomationNext.Contracts.ITarget>()
@@ -525,36 +525,36 @@ namespace UiPath_VelriRen
             };
             targetAnchorable3.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
             targetAnchorable3.IsResponsive = false;
-            targetAnchorable3.InformativeScreenshot = informativeScreenshot2;
+            targetAnchorable3.InformativeScreenshot = passwordInputScreenshot;
             targetAnchorable3.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue13,
+                Value = loginPageScopeSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable3.BrowserURL = browserURL1;
+            targetAnchorable3.BrowserURL = loginPageUrl;
             targetAnchorable3.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
             targetAnchorable3.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
             targetAnchorable3.DesignTimeScaleFactor = 0;
             targetAnchorable3.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable3.Guid = guid2;
+            targetAnchorable3.Guid = passwordTargetGuid;
             targetAnchorable3.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue20,
+                Value = passwordInputSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             targetAnchorable3.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue21,
+                Value = passwordInputFuzzySelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -564,49 +564,49 @@ namespace UiPath_VelriRen
             targetAnchorable3.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
             targetAnchorable3.FuzzyAccuracy = 0.5;
             targetAnchorable3.FuzzyMatches = 100;
-            targetAnchorable3.ImageBase64 = literalValue22;
+            targetAnchorable3.ImageBase64 = passwordInputImage;
             targetAnchorable3.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 315, 412, 29")));
             targetAnchorable3.IsNativeTextCaseSensitive = false;
             targetAnchorable3.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.InputBoxPassword;
             targetAnchorable3.Accuracy = 0.8;
             targetAnchorable3.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable3.FriendlyName = vbDisplayName7;
-            targetAnchorable3.Reference = outArgDesignTimeValue7;
-            targetAnchorable3.ContentHash = outArgDesignTimeValue8;
+            targetAnchorable3.FriendlyName = passwordInputFriendlyName;
+            targetAnchorable3.Reference = passwordInputReference;
+            targetAnchorable3.ContentHash = passwordInputContentHash;
             // The login button needs no anchor. Its submit type and "Login" text are specific
             // enough on this page.
             targetAnchorable4.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
             targetAnchorable4.IsResponsive = false;
-            targetAnchorable4.InformativeScreenshot = informativeScreenshot3;
+            targetAnchorable4.InformativeScreenshot = loginButtonScreenshot;
             targetAnchorable4.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue13,
+                Value = loginPageScopeSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable4.BrowserURL = browserURL1;
+            targetAnchorable4.BrowserURL = loginPageUrl;
             targetAnchorable4.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
             targetAnchorable4.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
             targetAnchorable4.DesignTimeScaleFactor = 0;
             targetAnchorable4.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable4.Guid = guid3;
+            targetAnchorable4.Guid = loginButtonTargetGuid;
             targetAnchorable4.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue26,
+                Value = loginButtonSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             targetAnchorable4.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue27,
+                Value = loginButtonFuzzySelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -616,49 +616,49 @@ namespace UiPath_VelriRen
             targetAnchorable4.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
             targetAnchorable4.FuzzyAccuracy = 0.5;
             targetAnchorable4.FuzzyMatches = 100;
-            targetAnchorable4.ImageBase64 = literalValue28;
+            targetAnchorable4.ImageBase64 = loginButtonImage;
             targetAnchorable4.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 391, 51, 29")));
             targetAnchorable4.IsNativeTextCaseSensitive = false;
             targetAnchorable4.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Button;
             targetAnchorable4.Accuracy = 0.8;
             targetAnchorable4.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable4.FriendlyName = vbDisplayName9;
-            targetAnchorable4.Reference = outArgDesignTimeValue9;
-            targetAnchorable4.ContentHash = outArgDesignTimeValue10;
+            targetAnchorable4.FriendlyName = loginButtonFriendlyName;
+            targetAnchorable4.Reference = loginButtonReference;
+            targetAnchorable4.ContentHash = loginButtonContentHash;
             // A second check of the greeting, this time after the click, to confirm that the login
             // succeeded.
             targetAnchorable5.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
             targetAnchorable5.IsResponsive = false;
-            targetAnchorable5.InformativeScreenshot = informativeScreenshot;
+            targetAnchorable5.InformativeScreenshot = greetingScreenshot;
             targetAnchorable5.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue5,
+                Value = dashboardScopeSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable5.BrowserURL = browserURL;
+            targetAnchorable5.BrowserURL = dashboardUrl;
             targetAnchorable5.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
             targetAnchorable5.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
             targetAnchorable5.DesignTimeScaleFactor = 0;
             targetAnchorable5.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable5.Guid = guid4;
+            targetAnchorable5.Guid = loginSucceededTargetGuid;
             targetAnchorable5.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue6,
+                Value = greetingSelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
             };
             targetAnchorable5.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
-                Value = literalValue7,
+                Value = greetingFuzzySelector,
                 Result = null,
-                DisplayName = literalDisplayName2
+                DisplayName = stringLiteralDisplayName
             })
             {
                 EvaluationOrder = -1
@@ -668,15 +668,15 @@ namespace UiPath_VelriRen
             targetAnchorable5.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
             targetAnchorable5.FuzzyAccuracy = 0.5;
             targetAnchorable5.FuzzyMatches = 100;
-            targetAnchorable5.ImageBase64 = literalValue8;
+            targetAnchorable5.ImageBase64 = greetingImage;
             targetAnchorable5.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("533, 196, 850, 33")));
             targetAnchorable5.IsNativeTextCaseSensitive = false;
             targetAnchorable5.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Any;
             targetAnchorable5.Accuracy = 0.8;
             targetAnchorable5.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable5.FriendlyName = vbValue4;
-            targetAnchorable5.Reference = outArgDesignTimeValue;
-            targetAnchorable5.ContentHash = outArgDesignTimeValue1;
+            targetAnchorable5.FriendlyName = greetingFriendlyName;
+            targetAnchorable5.Reference = greetingReference;
+            targetAnchorable5.ContentHash = greetingContentHash;
             // Steps inside the card, in order: log out if already signed in, type the email, type
             // the password, click Login, verify the greeting. Typing into a page that still shows
             // the dashboard would fail, which is why the logout must come first.
@@ -689,7 +689,7 @@ namespace UiPath_VelriRen
                         DelayAfter = null, 
                         ContinueOnError = null, 
                         Exists = null, 
-                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(vBExp)), 
+                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         Mode = UiPath.UIAutomationNext.Enums.NCheckStateMode.WaitAppear, 
                         CheckVisibility = false, 
                         IfExists = (System.Activities.Statements.Sequence)this.Init(new System.Activities.Statements.Sequence()
@@ -700,45 +700,45 @@ namespace UiPath_VelriRen
                                 {
                                     WorkflowFileName = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
                                     {
-                                        Value = vbValue2,
+                                        Value = logoutWorkflowFileName,
                                         Result = null,
-                                        DisplayName = literalDisplayName2
+                                        DisplayName = stringLiteralDisplayName
                                     })
                                     {
                                         EvaluationOrder = -1
                                     }, 
                                     TargetSession = UiPath.Core.Activities.InvokeWorkflowTargetSession.Current, 
                                     UnSafe = false, 
-                                    AssemblyName = literalValue2, 
+                                    AssemblyName = libraryAssemblyName, 
                                     ContinueOnError = null, 
                                     Timeout = null, 
                                     Arguments = new System.Collections.Generic.Dictionary<string, System.Activities.Argument>()
                                     {
                                         {
-                                            vbValue,
+                                            browserArgumentName,
                                             new System.Activities.InOutArgument<UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicReference<UiPath.Core.UiElement>()
                                             {
-                                                ExpressionText = vbValue,
+                                                ExpressionText = browserArgumentName,
                                                 Result = null,
-                                                DisplayName = vbDisplayName,
+                                                DisplayName = browserReferenceDisplayName,
                                             })
                                             {
                                                 EvaluationOrder = -1
                                             }
                                         },
                                         {
-                                            vbValue3,
-                                            new System.Activities.InArgument<int>(new Microsoft.VisualBasic.Activities.VisualBasicValue<int>(vbValue3))
+                                            timeoutDesiredArgumentName,
+                                            new System.Activities.InArgument<int>(new Microsoft.VisualBasic.Activities.VisualBasicValue<int>(timeoutDesiredArgumentName))
                                         }, 
                                     }, 
                                     LogEntry = null, 
                                     LogExit = null, 
                                     ArgumentsVariable = null, 
                                     Level = null, 
-                                    DisplayName = vbDisplayName2
+                                    DisplayName = invokeLogoutDisplayName
                                 }, "InvokeWorkflowFile_2"), 
                             },
-                            DisplayName = vbDisplayName3
+                            DisplayName = alreadyLoggedInBranchDisplayName
                         }, "Sequence_6"), 
                         IfNotExists = (System.Activities.Statements.Sequence)this.Init(new System.Activities.Statements.Sequence()
                         {
@@ -746,20 +746,20 @@ namespace UiPath_VelriRen
                             {
                                 (UiPath.Core.Activities.LogMessage)this.Init(new UiPath.Core.Activities.LogMessage()
                                 {
-                                    Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(literalValue4)), 
+                                    Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(notLoggedInMessage)), 
                                     Level = new System.Activities.InArgument<UiPath.Core.Activities.LogLevel>(new System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel>()
                                     {
                                         Value = UiPath.Core.Activities.LogLevel.Trace,
                                         Result = null,
-                                        DisplayName = literalDisplayName,
+                                        DisplayName = logLevelLiteralDisplayName,
                                     })
                                     {
                                         EvaluationOrder = -1
                                     }, 
-                                    DisplayName = literalDisplayName1
+                                    DisplayName = logMessageDisplayName
                                 }, "LogMessage_6"), 
                             },
-                            DisplayName = vbDisplayName4
+                            DisplayName = notLoggedInBranchDisplayName
                         }, "Sequence_7"), 
                         EnableIfExists = true, 
                         EnableIfNotExists = true, 
@@ -771,18 +771,18 @@ namespace UiPath_VelriRen
                         InScope = null, 
                         Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V2, 
                         Result = null, 
-                        DisplayName = vbDisplayName5
+                        DisplayName = checkAlreadyLoggedInDisplayName
                     }, "NCheckState_2"),
                     (UiPath.UIAutomationNext.Activities.NTypeInto)this.Init(new UiPath.UIAutomationNext.Activities.NTypeInto()
                     {
-                        Text = new System.Activities.InArgument<string>(new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(vbValue5)), 
+                        Text = new System.Activities.InArgument<string>(new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(userNameExpression)), 
                         SecureText = null, 
                         DelayBetweenKeys = null, 
                         ActivateBefore = new System.Activities.InArgument<bool>(new System.Activities.Expressions.Literal<bool>()
                         {
                             Value = true,
                             Result = null,
-                            DisplayName = literalDisplayName3,
+                            DisplayName = booleanLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -792,7 +792,7 @@ namespace UiPath_VelriRen
                         {
                             Value = UiPath.UIAutomationNext.Enums.NEmptyFieldMode.SingleLine,
                             Result = null,
-                            DisplayName = literalDisplayName9,
+                            DisplayName = emptyFieldModeLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -803,7 +803,7 @@ namespace UiPath_VelriRen
                         AlterIfDisabled = null, 
                         InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.SameAsCard, 
                         Target = targetAnchorable2, 
-                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(vBExp)), 
+                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         DelayAfter = null, 
                         DelayBefore = null, 
                         ContinueOnError = null, 
@@ -812,18 +812,18 @@ namespace UiPath_VelriRen
                         ScopeIdentifier = null, 
                         InScope = null, 
                         Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V2, 
-                        DisplayName = vbDisplayName6
+                        DisplayName = typeUserNameDisplayName
                     }, "NTypeInto_1"),
                     (UiPath.UIAutomationNext.Activities.NTypeInto)this.Init(new UiPath.UIAutomationNext.Activities.NTypeInto()
                     {
                         Text = null, 
-                        SecureText = new System.Activities.InArgument<System.Security.SecureString>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Security.SecureString>(vbValue6)), 
+                        SecureText = new System.Activities.InArgument<System.Security.SecureString>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Security.SecureString>(passwordExpression)), 
                         DelayBetweenKeys = null, 
                         ActivateBefore = new System.Activities.InArgument<bool>(new System.Activities.Expressions.Literal<bool>()
                         {
                             Value = true,
                             Result = null,
-                            DisplayName = literalDisplayName3,
+                            DisplayName = booleanLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -833,7 +833,7 @@ namespace UiPath_VelriRen
                         {
                             Value = UiPath.UIAutomationNext.Enums.NEmptyFieldMode.SingleLine,
                             Result = null,
-                            DisplayName = literalDisplayName9,
+                            DisplayName = emptyFieldModeLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -844,7 +844,7 @@ namespace UiPath_VelriRen
                         AlterIfDisabled = null, 
                         InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.SameAsCard, 
                         Target = targetAnchorable3, 
-                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(vBExp)), 
+                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         DelayAfter = null, 
                         DelayBefore = null, 
                         ContinueOnError = null, 
@@ -853,7 +853,7 @@ namespace UiPath_VelriRen
                         ScopeIdentifier = null, 
                         InScope = null, 
                         Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V2, 
-                        DisplayName = vbDisplayName8
+                        DisplayName = typePasswordDisplayName
                     }, "NTypeInto_2"),
                     (UiPath.UIAutomationNext.Activities.NClick)this.Init(new UiPath.UIAutomationNext.Activities.NClick()
                     {
@@ -861,7 +861,7 @@ namespace UiPath_VelriRen
                         {
                             Value = UiPath.UIAutomationNext.Enums.NKeyModifiers.None,
                             Result = null,
-                            DisplayName = literalDisplayName23,
+                            DisplayName = keyModifiersLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -870,7 +870,7 @@ namespace UiPath_VelriRen
                         {
                             Value = UiPath.UIAutomationNext.Enums.NClickType.Single,
                             Result = null,
-                            DisplayName = literalDisplayName24,
+                            DisplayName = clickTypeLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -879,7 +879,7 @@ namespace UiPath_VelriRen
                         {
                             Value = UiPath.UIAutomationNext.Enums.NMouseButton.Left,
                             Result = null,
-                            DisplayName = literalDisplayName25,
+                            DisplayName = mouseButtonLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -891,14 +891,14 @@ namespace UiPath_VelriRen
                         {
                             Value = true,
                             Result = null,
-                            DisplayName = literalDisplayName3,
+                            DisplayName = booleanLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
                         }, 
                         InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.SameAsCard, 
                         Target = targetAnchorable4, 
-                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(vBExp)), 
+                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         DelayAfter = null, 
                         DelayBefore = null, 
                         ContinueOnError = null, 
@@ -907,14 +907,14 @@ namespace UiPath_VelriRen
                         ScopeIdentifier = null, 
                         InScope = null, 
                         Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V2, 
-                        DisplayName = vbDisplayName10
+                        DisplayName = clickLoginDisplayName
                     }, "NClick_1"),
                     (UiPath.UIAutomationNext.Activities.NCheckState)this.Init(new UiPath.UIAutomationNext.Activities.NCheckState()
                     {
                         DelayAfter = null, 
                         ContinueOnError = null, 
                         Exists = null, 
-                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(vBExp)), 
+                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         Mode = UiPath.UIAutomationNext.Enums.NCheckStateMode.WaitAppear, 
                         CheckVisibility = false, 
                         IfExists = (System.Activities.Statements.Sequence)this.Init(new System.Activities.Statements.Sequence()
@@ -923,20 +923,20 @@ namespace UiPath_VelriRen
                             {
                                 (UiPath.Core.Activities.LogMessage)this.Init(new UiPath.Core.Activities.LogMessage()
                                 {
-                                    Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(literalValue29)), 
+                                    Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(loggedInMessage)), 
                                     Level = new System.Activities.InArgument<UiPath.Core.Activities.LogLevel>(new System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel>()
                                     {
                                         Value = UiPath.Core.Activities.LogLevel.Trace,
                                         Result = null,
-                                        DisplayName = literalDisplayName,
+                                        DisplayName = logLevelLiteralDisplayName,
                                     })
                                     {
                                         EvaluationOrder = -1
                                     }, 
-                                    DisplayName = literalDisplayName1
+                                    DisplayName = logMessageDisplayName
                                 }, "LogMessage_1"), 
                             },
-                            DisplayName = vbDisplayName11
+                            DisplayName = loginSucceededBranchDisplayName
                         }, "Sequence_4"), 
                         IfNotExists = (System.Activities.Statements.Sequence)this.Init(new System.Activities.Statements.Sequence()
                         {
@@ -944,25 +944,25 @@ namespace UiPath_VelriRen
                             {
                                 (UiPath.Core.Activities.LogMessage)this.Init(new UiPath.Core.Activities.LogMessage()
                                 {
-                                    Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(literalValue30)), 
+                                    Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(loginFailedMessage)), 
                                     Level = new System.Activities.InArgument<UiPath.Core.Activities.LogLevel>(new System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel>()
                                     {
                                         Value = UiPath.Core.Activities.LogLevel.Info,
                                         Result = null,
-                                        DisplayName = literalDisplayName,
+                                        DisplayName = logLevelLiteralDisplayName,
                                     })
                                     {
                                         EvaluationOrder = -1
                                     }, 
-                                    DisplayName = literalDisplayName1
+                                    DisplayName = logMessageDisplayName
                                 }, "LogMessage_2"), 
                                 (System.Activities.Statements.Throw)this.Init(new System.Activities.Statements.Throw()
                                 {
-                                    Exception = new System.Activities.InArgument<System.Exception>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Exception>(vBExp1)), 
-                                    DisplayName = vbDisplayName12
+                                    Exception = new System.Activities.InArgument<System.Exception>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Exception>(loginFailedExceptionExpression)), 
+                                    DisplayName = throwLoginFailedDisplayName
                                 }, "Throw_1"), 
                             },
-                            DisplayName = vbDisplayName13
+                            DisplayName = loginFailedBranchDisplayName
                         }, "Sequence_5"), 
                         EnableIfExists = true, 
                         EnableIfNotExists = true, 
@@ -974,10 +974,10 @@ namespace UiPath_VelriRen
                         InScope = null, 
                         Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V2, 
                         Result = null, 
-                        DisplayName = vbDisplayName14
+                        DisplayName = checkLoginSucceededDisplayName
                     }, "NCheckState_1"), 
                 },
-                DisplayName = vbDisplayName15
+                DisplayName = browserBodyDisplayName
             }, "Sequence_3");
             // Outer order matters. The browser check must come before the card, because the card
             // attaches through the Browser element that the check sets up.
@@ -987,70 +987,70 @@ namespace UiPath_VelriRen
                 {
                     (UiPath.Core.Activities.LogMessage)this.Init(new UiPath.Core.Activities.LogMessage()
                     {
-                        Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(literalValue)), 
+                        Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(startMessage)), 
                         Level = new System.Activities.InArgument<UiPath.Core.Activities.LogLevel>(new System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel>()
                         {
                             Value = UiPath.Core.Activities.LogLevel.Trace,
                             Result = null,
-                            DisplayName = literalDisplayName,
+                            DisplayName = logLevelLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
                         }, 
-                        DisplayName = literalDisplayName1
+                        DisplayName = logMessageDisplayName
                     }, "LogMessage_3"), 
                     (UiPath.Core.Activities.InvokeWorkflowFile)this.Init(new UiPath.Core.Activities.InvokeWorkflowFile()
                     {
                         WorkflowFileName = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
                         {
-                            Value = literalValue1,
+                            Value = checkBrowserWorkflowFileName,
                             Result = null,
-                            DisplayName = literalDisplayName2
+                            DisplayName = stringLiteralDisplayName
                         })
                         {
                             EvaluationOrder = -1
                         }, 
                         TargetSession = UiPath.Core.Activities.InvokeWorkflowTargetSession.Current, 
                         UnSafe = false, 
-                        AssemblyName = literalValue2, 
+                        AssemblyName = libraryAssemblyName, 
                         ContinueOnError = null, 
                         Timeout = null, 
                         Arguments = new System.Collections.Generic.Dictionary<string, System.Activities.Argument>()
                         {
                             {
-                                vbValue,
+                                browserArgumentName,
                                 new System.Activities.InOutArgument<UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicReference<UiPath.Core.UiElement>()
                                 {
-                                    ExpressionText = vbValue,
+                                    ExpressionText = browserArgumentName,
                                     Result = null,
-                                    DisplayName = vbDisplayName,
+                                    DisplayName = browserReferenceDisplayName,
                                 })
                                 {
                                     EvaluationOrder = -1
                                 }
                             },
                             {
-                                literalValue3,
+                                shouldMaximizeArgumentName,
                                 new System.Activities.InArgument<bool>(new System.Activities.Expressions.Literal<bool>()
                                 {
                                     Value = true,
                                     Result = null,
-                                    DisplayName = literalDisplayName3,
+                                    DisplayName = booleanLiteralDisplayName,
                                 })
                                 {
                                     EvaluationOrder = -1
                                 }
                             },
                             {
-                                vbValue1,
-                                new System.Activities.InArgument<string>(new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(vbValue1))
+                                urlArgumentName,
+                                new System.Activities.InArgument<string>(new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(urlArgumentName))
                             }, 
                         }, 
                         LogEntry = null, 
                         LogExit = null, 
                         ArgumentsVariable = null, 
                         Level = null, 
-                        DisplayName = vbDisplayName1
+                        DisplayName = invokeCheckBrowserDisplayName
                     }, "InvokeWorkflowFile_1"), 
                     (UiPath.UIAutomationNext.Activities.NApplicationCard)this.Init(new UiPath.UIAutomationNext.Activities.NApplicationCard()
                     {
@@ -1058,13 +1058,13 @@ namespace UiPath_VelriRen
                         Body = activityActionTyped, 
                         TargetApp = null, 
                         ContinueOnError = null, 
-                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(vBExp)), 
-                        InUiElement = new System.Activities.InArgument<UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicValue<UiPath.Core.UiElement>(vbValue)), 
+                        Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
+                        InUiElement = new System.Activities.InArgument<UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicValue<UiPath.Core.UiElement>(browserArgumentName)), 
                         OutUiElement = new System.Activities.OutArgument<UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicReference<UiPath.Core.UiElement>()
                         {
-                            ExpressionText = vbValue,
+                            ExpressionText = browserArgumentName,
                             Result = null,
-                            DisplayName = vbDisplayName,
+                            DisplayName = browserReferenceDisplayName,
                         })
                         {
                             EvaluationOrder = -1
@@ -1083,24 +1083,24 @@ namespace UiPath_VelriRen
                         ConnectionId = null, 
                         ConnectionName = null, 
                         IsAuthenticationRequired = false, 
-                        DisplayName = vbDisplayName16
+                        DisplayName = useBrowserDisplayName
                     }, "NApplicationCard_2"), 
                     (UiPath.Core.Activities.LogMessage)this.Init(new UiPath.Core.Activities.LogMessage()
                     {
-                        Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(literalValue31)), 
+                        Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(endMessage)), 
                         Level = new System.Activities.InArgument<UiPath.Core.Activities.LogLevel>(new System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel>()
                         {
                             Value = UiPath.Core.Activities.LogLevel.Trace,
                             Result = null,
-                            DisplayName = literalDisplayName,
+                            DisplayName = logLevelLiteralDisplayName,
                         })
                         {
                             EvaluationOrder = -1
                         }, 
-                        DisplayName = literalDisplayName1
+                        DisplayName = logMessageDisplayName
                     }, "LogMessage_4"), 
                 },
-                DisplayName = vbDisplayName17
+                DisplayName = mainSequenceDisplayName
             }, "Sequence_2");
         }
 
