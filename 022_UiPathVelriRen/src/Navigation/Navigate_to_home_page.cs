@@ -62,7 +62,7 @@ namespace UiPath_VelriRen.Navigation
 
             // The Home link of the menu that every signed-in page carries, so the scope takes any
             // ACME page title.
-            var nClick_1_Target = new global::UiPath.UIAutomationNext.TargetAnchorable()
+            var homeLinkTarget = new global::UiPath.UIAutomationNext.TargetAnchorable()
             {
                 ScopeSelectorArgument = "<html title='ACME System 1 - *' />",
                 FullSelectorArgument = "<webctrl aaname='Home' parentid='dashmenu' tag='A' />",
@@ -71,7 +71,7 @@ namespace UiPath_VelriRen.Navigation
                 ElementType = global::UiPath.UIAutomationNext.Enums.UIElementType.Link,
                 FriendlyName = "'Home'",
             };
-            var nCheckState_1_Target = new global::UiPath.UIAutomationNext.TargetAnchorable()
+            var homePageMarkerTarget = new global::UiPath.UIAutomationNext.TargetAnchorable()
             {
                 ScopeSelectorArgument = "<html title='ACME System 1 - Dashboard' />",
                 FullSelectorArgument = "<webctrl tag='H1' aaname='Welcome, * to System 1.' />",
@@ -82,85 +82,85 @@ namespace UiPath_VelriRen.Navigation
             };
 
             // A missing Home link (no one signed in) goes on to the check, which reports it.
-            global::UiPath.UIAutomationNext.Activities.NClick nClick_1 = new global::UiPath.UIAutomationNext.Activities.NClick
+            global::UiPath.UIAutomationNext.Activities.NClick clickHome = new global::UiPath.UIAutomationNext.Activities.NClick
             {
                 KeyModifiers = global::UiPath.UIAutomationNext.Enums.NKeyModifiers.None,
                 ClickType = global::UiPath.UIAutomationNext.Enums.NClickType.Single,
                 MouseButton = global::UiPath.UIAutomationNext.Enums.NMouseButton.Left,
                 ActivateBefore = true,
-                Target = nClick_1_Target,
+                Target = homeLinkTarget,
                 Timeout = new System.Activities.InArgument<System.Double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Double>(timeoutExpression)),
                 ContinueOnError = true,
                 ScopeIdentifier = scopeIdentifier,
                 DisplayName = "Click 'Home'",
             };
-            Init(nClick_1, "NClick_1");
+            Init(clickHome, "NClick_1");
 
-            global::UiPath.Core.Activities.LogMessage logMessage_3 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logNavigated = new global::UiPath.Core.Activities.LogMessage
             {
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"Navigated to Home successfully\"")),
                 Level = global::UiPath.Core.Activities.LogLevel.Info,
                 DisplayName = "Log Message",
             };
-            Init(logMessage_3, "LogMessage_3");
+            Init(logNavigated, "LogMessage_3");
 
-            global::UiPath.Core.Activities.LogMessage logMessage_4 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logNotNavigated = new global::UiPath.Core.Activities.LogMessage
             {
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"Could not navigate to Home successfully\"")),
                 Level = global::UiPath.Core.Activities.LogLevel.Error,
                 DisplayName = "Log Message",
             };
-            Init(logMessage_4, "LogMessage_4");
+            Init(logNotNavigated, "LogMessage_4");
 
-            var throw_1 = new System.Activities.Statements.Throw
+            var failNavigation = new System.Activities.Statements.Throw
             {
                 Exception = new System.Activities.InArgument<System.Exception>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Exception>("new System.Exception(\"Could not navigate to home\")")),
                 DisplayName = "Throw - SE: Could not navigate to home",
             };
-            Init(throw_1, "Throw_1");
+            Init(failNavigation, "Throw_1");
 
-            var sequence_4 = new System.Activities.Statements.Sequence
+            var notNavigatedSequence = new System.Activities.Statements.Sequence
             {
-                Activities = {logMessage_4, throw_1},
+                Activities = {logNotNavigated, failNavigation},
                 DisplayName = "Target does not appear - could not navigate to Home",
             };
-            Init(sequence_4, "Sequence_4");
+            Init(notNavigatedSequence, "Sequence_4");
 
-            global::UiPath.UIAutomationNext.Activities.NCheckState nCheckState_1 = new global::UiPath.UIAutomationNext.Activities.NCheckState
+            global::UiPath.UIAutomationNext.Activities.NCheckState checkHomePage = new global::UiPath.UIAutomationNext.Activities.NCheckState
             {
                 Timeout = new System.Activities.InArgument<System.Double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Double>(timeoutExpression)),
                 Mode = global::UiPath.UIAutomationNext.Enums.NCheckStateMode.WaitAppear,
-                IfExists = logMessage_3,
-                IfNotExists = sequence_4,
+                IfExists = logNavigated,
+                IfNotExists = notNavigatedSequence,
                 EnableIfExists = true,
                 EnableIfNotExists = true,
-                Target = nCheckState_1_Target,
+                Target = homePageMarkerTarget,
                 DisplayName = "Check App State 'Welcome'",
             };
-            Init(nCheckState_1, "NCheckState_1");
+            Init(checkHomePage, "NCheckState_1");
 
-            var sequence_2 = new System.Activities.Statements.Sequence
+            var browserBody = new System.Activities.Statements.Sequence
             {
-                Activities = {nClick_1, nCheckState_1},
+                Activities = {clickHome, checkHomePage},
                 DisplayName = "Do - navigate to home page",
             };
-            Init(sequence_2, "Sequence_2");
+            Init(browserBody, "Sequence_2");
 
-            global::UiPath.Core.Activities.LogMessage logMessage_1 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logStart = new global::UiPath.Core.Activities.LogMessage
             {
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"Start navigating to Home\"")),
                 Level = global::UiPath.Core.Activities.LogLevel.Trace,
                 DisplayName = "Log Message",
             };
-            Init(logMessage_1, "LogMessage_1");
+            Init(logStart, "LogMessage_1");
 
-            global::UiPath.UIAutomationNext.Activities.NApplicationCard nApplicationCard_1 = new global::UiPath.UIAutomationNext.Activities.NApplicationCard
+            global::UiPath.UIAutomationNext.Activities.NApplicationCard useBrowser = new global::UiPath.UIAutomationNext.Activities.NApplicationCard
             {
                 Body = new System.Activities.ActivityAction<System.Object>()
                 {
                     Argument = new System.Activities.DelegateInArgument<System.Object>() { Name = "WSSessionData" },
                     DisplayName = "ActivityAction`1",
-                    Handler = sequence_2,
+                    Handler = browserBody,
                 },
                 Timeout = new System.Activities.InArgument<System.Double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Double>(timeoutExpression)),
                 InUiElement = new System.Activities.InArgument<global::UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicValue<global::UiPath.Core.UiElement>("Browser")),
@@ -169,24 +169,24 @@ namespace UiPath_VelriRen.Navigation
                 ScopeGuid = scopeIdentifier,
                 DisplayName = "Use Application/Browser 'Home'",
             };
-            Init(nApplicationCard_1, "NApplicationCard_1");
+            Init(useBrowser, "NApplicationCard_1");
 
-            global::UiPath.Core.Activities.LogMessage logMessage_2 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logEnd = new global::UiPath.Core.Activities.LogMessage
             {
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"End navigating to Home\"")),
                 Level = global::UiPath.Core.Activities.LogLevel.Trace,
                 DisplayName = "Log Message",
             };
-            Init(logMessage_2, "LogMessage_2");
+            Init(logEnd, "LogMessage_2");
 
-            var sequence_1 = new System.Activities.Statements.Sequence
+            var main = new System.Activities.Statements.Sequence
             {
-                Activities = {logMessage_1, nApplicationCard_1, logMessage_2},
+                Activities = {logStart, useBrowser, logEnd},
                 DisplayName = "Navigate_to_home_page",
             };
-            Init(sequence_1, "Sequence_1");
+            Init(main, "Sequence_1");
 
-            return sequence_1;
+            return main;
         }
 
         private object Init(object node, string idRef)

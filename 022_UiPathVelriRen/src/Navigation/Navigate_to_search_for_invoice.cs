@@ -267,13 +267,13 @@ namespace UiPath_VelriRen.Navigation
             // application card, both clicks and the state check all share it.
             var timeoutExpression = "Convert.ToDouble(TimeoutDesired)";
             // This ties the first click to the application card. It is set as ScopeGuid on the
-            // card and as ScopeIdentifier on nClick_1, so if you edit one you must edit the other.
+            // card and as ScopeIdentifier on clickInvoicesMenu, so if you edit one you must edit the other.
             var scopeIdentifier = "41387d8d-5f84-44f3-aa94-93b2d43f94bb";
 
             // Target for the Invoices menu button on the dashboard page. The search tries the
             // strict selector, then the fuzzy selector, then the image, so the image here is only
             // a last resort.
-            var nClick_1_Target = new global::UiPath.UIAutomationNext.TargetAnchorable()
+            var invoicesMenuTarget = new global::UiPath.UIAutomationNext.TargetAnchorable()
             {
                 // DesignTimeScaleFactor and DesignTimeRectangle record where the element was seen
                 // at design time. The selectors and image decide the match.
@@ -318,7 +318,7 @@ namespace UiPath_VelriRen.Navigation
             // Target for the Search for Invoice link. It is still scoped to the dashboard title
             // because the menu opens on the same page. The plain Selector step is left out, so
             // only the fuzzy selector and the image are tried.
-            var nClick_2_Target = new global::UiPath.UIAutomationNext.TargetAnchorable()
+            var searchForInvoiceTarget = new global::UiPath.UIAutomationNext.TargetAnchorable()
             {
                 // FuzzyAccuracy 0.5 and Accuracy 0.8 are match thresholds between 0 and 1. Raising
                 // them makes a match stricter; lowering them allows looser matches.
@@ -363,7 +363,7 @@ namespace UiPath_VelriRen.Navigation
             // The element that proves the search page loaded: a paragraph matched only under the
             // search page title. In the fuzzy selector's check:text, &apos; stands for the
             // apostrophe in the visible text.
-            var nCheckState_1_Target = new global::UiPath.UIAutomationNext.TargetAnchorable()
+            var searchPageMarkerTarget = new global::UiPath.UIAutomationNext.TargetAnchorable()
             {
                 // Presence marker only; this target is never clicked.
                 Visibility = default(global::UiPath.UIAutomationNext.Enums.NElementVisibility),
@@ -405,9 +405,9 @@ namespace UiPath_VelriRen.Navigation
                 ContentHash = "4DT7roihJUCVaUfWaM35Jg",
             };
 
-            // Opens the Invoices menu. This has to run before nClick_2, because the link it
-            // reveals is what nClick_2 looks for.
-            global::UiPath.UIAutomationNext.Activities.NClick nClick_1 = new global::UiPath.UIAutomationNext.Activities.NClick
+            // Opens the Invoices menu. This has to run before clickSearchForInvoice, because the link it
+            // reveals is what clickSearchForInvoice looks for.
+            global::UiPath.UIAutomationNext.Activities.NClick clickInvoicesMenu = new global::UiPath.UIAutomationNext.Activities.NClick
             {
                 // A plain single left click with no modifier keys. ActivateBefore brings the
                 // window to the front first.
@@ -438,7 +438,7 @@ namespace UiPath_VelriRen.Navigation
                     DisplayName = "Literal<Boolean>",
                 }),
                 InteractionMode = default(global::UiPath.UIAutomationNext.Enums.NChildInteractionMode),
-                Target = nClick_1_Target,
+                Target = invoicesMenuTarget,
                 Timeout = new System.Activities.InArgument<System.Double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Double>(timeoutExpression)),
                 DelayAfter = null,
                 DelayBefore = null,
@@ -452,13 +452,13 @@ namespace UiPath_VelriRen.Navigation
             };
             // Registers the click under its id. Every node passed to Init must be a distinct
             // object, or Add throws.
-            Init(nClick_1, "NClick_1");
+            Init(clickInvoicesMenu, "NClick_1");
 
             // Clicks the link inside the menu just opened. ScopeIdentifier is null here, unlike
-            // nClick_1, so this click is not tied to the scope guid.
-            global::UiPath.UIAutomationNext.Activities.NClick nClick_2 = new global::UiPath.UIAutomationNext.Activities.NClick
+            // clickInvoicesMenu, so this click is not tied to the scope guid.
+            global::UiPath.UIAutomationNext.Activities.NClick clickSearchForInvoice = new global::UiPath.UIAutomationNext.Activities.NClick
             {
-                // The same plain click settings as nClick_1.
+                // The same plain click settings as clickInvoicesMenu.
                 KeyModifiers = new System.Activities.InArgument<global::UiPath.UIAutomationNext.Enums.NKeyModifiers>(new System.Activities.Expressions.Literal<global::UiPath.UIAutomationNext.Enums.NKeyModifiers>
                 {
                     // No modifier keys.
@@ -486,7 +486,7 @@ namespace UiPath_VelriRen.Navigation
                     DisplayName = "Literal<Boolean>",
                 }),
                 InteractionMode = default(global::UiPath.UIAutomationNext.Enums.NChildInteractionMode),
-                Target = nClick_2_Target,
+                Target = searchForInvoiceTarget,
                 Timeout = new System.Activities.InArgument<System.Double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Double>(timeoutExpression)),
                 DelayAfter = null,
                 DelayBefore = null,
@@ -499,10 +499,10 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Click 'Search for invoice'",
             };
             // Registers the second click.
-            Init(nClick_2, "NClick_2");
+            Init(clickSearchForInvoice, "NClick_2");
 
             // Success branch: logs at Info only. Nothing is returned to the caller.
-            global::UiPath.Core.Activities.LogMessage logMessage_3 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logNavigated = new global::UiPath.Core.Activities.LogMessage
             {
                 // The message is a VB string literal, so the inner escaped quotes are required.
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"Navigated successfully to search for invoices\"")),
@@ -515,20 +515,20 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Log Message",
             };
             // Registers the success log.
-            Init(logMessage_3, "LogMessage_3");
+            Init(logNavigated, "LogMessage_3");
 
             // Runs when the check finds the search page element.
-            var sequence_4 = new System.Activities.Statements.Sequence
+            var navigatedSequence = new System.Activities.Statements.Sequence
             {
-                Activities = {logMessage_3},
+                Activities = {logNavigated},
                 DisplayName = "Target appears - navigated to Invoices",
             };
             // Registers the success branch.
-            Init(sequence_4, "Sequence_4");
+            Init(navigatedSequence, "Sequence_4");
 
             // Failure branch, step one: log at Error before throwing, so the reason is recorded
             // even if the caller catches the exception.
-            global::UiPath.Core.Activities.LogMessage logMessage_4 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logNotNavigated = new global::UiPath.Core.Activities.LogMessage
             {
                 // The VB string literal for the failure message.
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"Could not navigate to search for invoices\"")),
@@ -541,32 +541,32 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Log Message",
             };
             // Registers the failure log.
-            Init(logMessage_4, "LogMessage_4");
+            Init(logNotNavigated, "LogMessage_4");
 
             // Throws a plain System.Exception. It leaves this activity, skips the end trace log,
             // and goes to the caller.
-            var throw_1 = new System.Activities.Statements.Throw
+            var failNavigation = new System.Activities.Statements.Throw
             {
                 Exception = new System.Activities.InArgument<System.Exception>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Exception>("new System.Exception(\"Could not navigate to Search for invoices\")")),
                 DisplayName = "Throw - SE: Could not navigate to search for invoices",
             };
             // Registers the throw.
-            Init(throw_1, "Throw_1");
+            Init(failNavigation, "Throw_1");
 
             // The log must come before the throw; a Sequence stops at the throw, so anything
             // placed after it never runs.
-            var sequence_5 = new System.Activities.Statements.Sequence
+            var notNavigatedSequence = new System.Activities.Statements.Sequence
             {
-                Activities = {logMessage_4, throw_1},
+                Activities = {logNotNavigated, failNavigation},
                 DisplayName = "Target does not appear - could not navigate to Invoices",
             };
             // Registers the failure branch.
-            Init(sequence_5, "Sequence_5");
+            Init(notNavigatedSequence, "Sequence_5");
 
             // Waits up to the timeout for the search page marker, then runs exactly one branch.
             // Both branches are enabled, so a missing element leads to the throw rather than a
             // silent pass.
-            global::UiPath.UIAutomationNext.Activities.NCheckState nCheckState_1 = new global::UiPath.UIAutomationNext.Activities.NCheckState
+            global::UiPath.UIAutomationNext.Activities.NCheckState checkSearchPage = new global::UiPath.UIAutomationNext.Activities.NCheckState
             {
                 // CheckVisibility is false, so the element only has to be present, not shown on
                 // screen.
@@ -576,12 +576,12 @@ namespace UiPath_VelriRen.Navigation
                 Timeout = new System.Activities.InArgument<System.Double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Double>(timeoutExpression)),
                 Mode = default(global::UiPath.UIAutomationNext.Enums.NCheckStateMode),
                 CheckVisibility = false,
-                IfExists = sequence_4,
-                IfNotExists = sequence_5,
+                IfExists = navigatedSequence,
+                IfNotExists = notNavigatedSequence,
                 EnableIfExists = true,
                 EnableIfNotExists = true,
                 DelayBefore = null,
-                Target = nCheckState_1_Target,
+                Target = searchPageMarkerTarget,
                 InUiElement = null,
                 OutUiElement = null,
                 ScopeIdentifier = null,
@@ -591,40 +591,40 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Check App State 'You may'",
             };
             // Registers the state check.
-            Init(nCheckState_1, "NCheckState_1");
+            Init(checkSearchPage, "NCheckState_1");
 
             // Wrapper holding the verification step.
-            var sequence_3 = new System.Activities.Statements.Sequence
+            var verifySequence = new System.Activities.Statements.Sequence
             {
-                Activities = {nCheckState_1},
+                Activities = {checkSearchPage},
                 DisplayName = "Do - verify if navigation successfully",
             };
             // Registers the verification wrapper.
-            Init(sequence_3, "Sequence_3");
+            Init(verifySequence, "Sequence_3");
 
             // The steps must run in order: open the menu, click the link, then verify. The check
             // has to come last, because it looks for the page that the second click opens.
-            var sequence_2 = new System.Activities.Statements.Sequence
+            var browserBody = new System.Activities.Statements.Sequence
             {
-                Activities = {nClick_1, nClick_2, sequence_3},
+                Activities = {clickInvoicesMenu, clickSearchForInvoice, verifySequence},
                 DisplayName = "Do - navigate to search for invoice",
             };
             // Registers the navigation sequence.
-            Init(sequence_2, "Sequence_2");
+            Init(browserBody, "Sequence_2");
 
             // Body of the browser scope. The handler never reads the WSSessionData argument.
-            var nApplicationCard_1_Body = new System.Activities.ActivityAction<System.Object>()
+            var cardBody = new System.Activities.ActivityAction<System.Object>()
             {
                 Argument = new System.Activities.DelegateInArgument<System.Object>()
                 {
                     Name = "WSSessionData",
                 },
                 DisplayName = "ActivityAction`1",
-                Handler = sequence_2,
+                Handler = browserBody,
             };
 
             // Trace-level start marker; it only shows when trace logging is enabled.
-            global::UiPath.Core.Activities.LogMessage logMessage_1 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logStart = new global::UiPath.Core.Activities.LogMessage
             {
                 // A VB string literal.
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"Start navigating to search for invoice\"")),
@@ -637,17 +637,17 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Log Message",
             };
             // Registers the start log.
-            Init(logMessage_1, "LogMessage_1");
+            Init(logStart, "LogMessage_1");
 
             // These keys must match the argument names declared by the invoked workflow file. The
             // same text is also used as the VB expression, which binds each one to this activity's
             // argument of the same name.
-            var invokeWorkflowFile_1_Arguments_Browser = "Browser";
+            var browserArgumentName = "Browser";
             // Passed in only. The home page workflow receives the same timeout value.
-            var invokeWorkflowFile_1_Arguments_TimeoutDesired = "TimeoutDesired";
+            var timeoutDesiredArgumentName = "TimeoutDesired";
             // Brings the browser to the home page before the scope attaches. The clicks expect the
             // dashboard page, and their targets are scoped to its title.
-            global::UiPath.Core.Activities.InvokeWorkflowFile invokeWorkflowFile_1 = new global::UiPath.Core.Activities.InvokeWorkflowFile
+            global::UiPath.Core.Activities.InvokeWorkflowFile navigateToHome = new global::UiPath.Core.Activities.InvokeWorkflowFile
             {
                 // The path is relative to the project, and the backslash is escaped.
                 WorkflowFileName = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>
@@ -662,14 +662,14 @@ namespace UiPath_VelriRen.Navigation
                 Timeout = null,
                 Arguments = new System.Collections.Generic.Dictionary<string, System.Activities.Argument>
                 {
-                    {invokeWorkflowFile_1_Arguments_Browser, new System.Activities.InOutArgument<global::UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicReference<global::UiPath.Core.UiElement>()
+                    {browserArgumentName, new System.Activities.InOutArgument<global::UiPath.Core.UiElement>(new Microsoft.VisualBasic.Activities.VisualBasicReference<global::UiPath.Core.UiElement>()
                     {
                         // A VBReference, not a value, so an element assigned by the home page
                         // workflow is written back into Browser.
-                        ExpressionText = invokeWorkflowFile_1_Arguments_Browser,
+                        ExpressionText = browserArgumentName,
                         DisplayName = "VisualBasicReference<UiElement>",
                     })},
-                    {invokeWorkflowFile_1_Arguments_TimeoutDesired, new System.Activities.InArgument<int>(new Microsoft.VisualBasic.Activities.VisualBasicValue<int>(invokeWorkflowFile_1_Arguments_TimeoutDesired))},
+                    {timeoutDesiredArgumentName, new System.Activities.InArgument<int>(new Microsoft.VisualBasic.Activities.VisualBasicValue<int>(timeoutDesiredArgumentName))},
                 },
                 LogEntry = null,
                 LogExit = null,
@@ -678,15 +678,15 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Invoke Navigate to home page workflow",
             };
             // Registers the invoke.
-            Init(invokeWorkflowFile_1, "InvokeWorkflowFile_1");
+            Init(navigateToHome, "InvokeWorkflowFile_1");
 
             // Attaches to the element in Browser instead of opening a new one. OutUiElement writes
             // it back to Browser, so the caller's in/out argument reflects it.
-            global::UiPath.UIAutomationNext.Activities.NApplicationCard nApplicationCard_1 = new global::UiPath.UIAutomationNext.Activities.NApplicationCard
+            global::UiPath.UIAutomationNext.Activities.NApplicationCard useBrowser = new global::UiPath.UIAutomationNext.Activities.NApplicationCard
             {
-                // ScopeGuid below must equal nClick_1's ScopeIdentifier.
+                // ScopeGuid below must equal clickInvoicesMenu's ScopeIdentifier.
                 OCREngine = null,
-                Body = nApplicationCard_1_Body,
+                Body = cardBody,
                 TargetApp = null,
                 ContinueOnError = null,
                 Timeout = new System.Activities.InArgument<System.Double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Double>(timeoutExpression)),
@@ -714,11 +714,11 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Use Application/Browser 'Dashboard'",
             };
             // Registers the browser scope.
-            Init(nApplicationCard_1, "NApplicationCard_1");
+            Init(useBrowser, "NApplicationCard_1");
 
             // Trace-level end marker. It is reached only if the check succeeds, because the
             // failure branch throws first.
-            global::UiPath.Core.Activities.LogMessage logMessage_2 = new global::UiPath.Core.Activities.LogMessage
+            global::UiPath.Core.Activities.LogMessage logEnd = new global::UiPath.Core.Activities.LogMessage
             {
                 // A VB string literal.
                 Message = new System.Activities.InArgument<object>(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"End navigating to search for invoice\"")),
@@ -731,20 +731,20 @@ namespace UiPath_VelriRen.Navigation
                 DisplayName = "Log Message",
             };
             // Registers the end log.
-            Init(logMessage_2, "LogMessage_2");
+            Init(logEnd, "LogMessage_2");
 
             // The home page invoke must come before the scope, so that the scope attaches to the
             // dashboard page.
-            var sequence_1 = new System.Activities.Statements.Sequence
+            var main = new System.Activities.Statements.Sequence
             {
-                Activities = {logMessage_1, invokeWorkflowFile_1, nApplicationCard_1, logMessage_2},
+                Activities = {logStart, navigateToHome, useBrowser, logEnd},
                 DisplayName = "Navigate_to_search_for_invoice",
             };
             // Registers the root sequence.
-            Init(sequence_1, "Sequence_1");
+            Init(main, "Sequence_1");
 
             // The root activity that the runtime executes.
-            return sequence_1;
+            return main;
         }
 
         /// <summary>
