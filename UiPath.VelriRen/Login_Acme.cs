@@ -243,7 +243,7 @@ namespace UiPath_VelriRen
             string alreadyLoggedInBranchDisplayName = "Target appears";
             string notLoggedInMessage = "\"Not already logged in\"";
             string notLoggedInBranchDisplayName = "Target does not appear";
-            UiPath.UIAutomationNext.TargetAnchorable targetAnchorable1 = new UiPath.UIAutomationNext.TargetAnchorable();
+            UiPath.UIAutomationNext.TargetAnchorable alreadyLoggedInTarget = new UiPath.UIAutomationNext.TargetAnchorable();
             string greetingScreenshot = "656fc4c2ceca049efb670f5d53ef8866.png";
             // The dashboard page title scopes the greeting search. The greeting is only looked for
             // in a window whose title matches this.
@@ -263,8 +263,8 @@ namespace UiPath_VelriRen
             string checkAlreadyLoggedInDisplayName = "Check App State 'Welcome, user@example.com'";
             string userNameExpression = "Username";
             string emptyFieldModeLiteralDisplayName = "Literal<NEmptyFieldMode>";
-            UiPath.UIAutomationNext.TargetAnchorable targetAnchorable2 = new UiPath.UIAutomationNext.TargetAnchorable();
-            UiPath.UIAutomationNext.Target target1 = new UiPath.UIAutomationNext.Target();
+            UiPath.UIAutomationNext.TargetAnchorable userNameInputTarget = new UiPath.UIAutomationNext.TargetAnchorable();
+            UiPath.UIAutomationNext.Target userNameLabelAnchor = new UiPath.UIAutomationNext.Target();
             // Anchor for the email box. The label's position helps pick the right input when
             // several inputs match the selector.
             string userNameLabelSelector = "<webctrl idx='1' tag='LABEL' />";
@@ -285,8 +285,8 @@ namespace UiPath_VelriRen
             string userNameInputContentHash = "T6u3Z55uoEOGHcqbVJnazg";
             string typeUserNameDisplayName = "Type Into 'Email'";
             string passwordExpression = "Password";
-            UiPath.UIAutomationNext.TargetAnchorable targetAnchorable3 = new UiPath.UIAutomationNext.TargetAnchorable();
-            UiPath.UIAutomationNext.Target target2 = new UiPath.UIAutomationNext.Target();
+            UiPath.UIAutomationNext.TargetAnchorable passwordInputTarget = new UiPath.UIAutomationNext.TargetAnchorable();
+            UiPath.UIAutomationNext.Target passwordLabelAnchor = new UiPath.UIAutomationNext.Target();
             string passwordLabelSelector = "<webctrl aaname='Password:' tag='LABEL' />";
             string passwordLabelFuzzySelector = "<webctrl aaname='Password:' tag='LABEL' type='' check:text='Password:' />";
             string passwordLabelImage = "iVBORw0KGgoAAAANSUhEUgAAAEAAAAAVCAYAAAD2KuiaAAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAAJcEhZcwAADsMAAA7DAcdvqGQAAAFsSURBVFhH7ZSLicMwEESvJ5fhNlyGu3AVLsNluBodz+jBRImJuXBwhzywbFbaz+xEyVfpHLcA1XeLW4Dqu8UtQPUHxnEswzA82DzP9fb/YV3XYwf8GZ4EwMSyLG8b/GV8LMC+7w+vQEG0bduOc5CvZ5qmelqOnKyRDPnmmeMc48y1Hg5Cvt7DNznSD28fY/LEZQEkZTF5LuBQ7lrVMw/PHZAMsN7Z2S85yUEROCfmHCRf4LwfCyARGwDPMHNtjElGtLlCociXKAY5YsyFcz7n9sJzL7Jnxlnf4u2foGpLJof7WeXTVDkFw1hAEHufYhu/WkCxQHIA9vhIgGyYaJ/PWa4Ec1GQIknIXKx9CcSK3grg3JaDC/+KAKmuxMyVuOAzgrm0v8mWoD2tNU4Oycm55IG8A+08eSlA+yWCywIAirV2aeq8yx6S1iQPJEwvYK4LiLP6V3wV2T74ywL0iFuA6rvFLUD13aJzAUr5BkvY184Izvz9AAAAAElFTkSuQmCC";
@@ -303,7 +303,7 @@ namespace UiPath_VelriRen
             string keyModifiersLiteralDisplayName = "Literal<NKeyModifiers>";
             string clickTypeLiteralDisplayName = "Literal<NClickType>";
             string mouseButtonLiteralDisplayName = "Literal<NMouseButton>";
-            UiPath.UIAutomationNext.TargetAnchorable targetAnchorable4 = new UiPath.UIAutomationNext.TargetAnchorable();
+            UiPath.UIAutomationNext.TargetAnchorable loginButtonTarget = new UiPath.UIAutomationNext.TargetAnchorable();
             string loginButtonScreenshot = "d8b2cb927528243e74d9b8011b9ecd54.png";
             string loginButtonTargetGuid = "f3878cbe-30bd-4bdf-acae-b120a3930bbd";
             string loginButtonSelector = "<webctrl tag='BUTTON' type='submit' />";
@@ -319,7 +319,7 @@ namespace UiPath_VelriRen
             string loginFailedExceptionExpression = "new System.Exception(\"Could not log in successfully\")";
             string throwLoginFailedDisplayName = "Throw - SE: Could not log in successfully";
             string loginFailedBranchDisplayName = "Target does not appear - Could not login successfully";
-            UiPath.UIAutomationNext.TargetAnchorable targetAnchorable5 = new UiPath.UIAutomationNext.TargetAnchorable();
+            UiPath.UIAutomationNext.TargetAnchorable loginSucceededTarget = new UiPath.UIAutomationNext.TargetAnchorable();
             string loginSucceededTargetGuid = "7bca78aa-2888-4aeb-b67a-f7ea0238ae86";
             string checkLoginSucceededDisplayName = "Check App State - Login successful";
             string browserBodyDisplayName = "Do - Login";
@@ -332,13 +332,13 @@ namespace UiPath_VelriRen
             delegateInArg.Name = sessionDataArgumentName;
             activityActionTyped.Argument = delegateInArg;
             activityActionTyped.DisplayName = browserActionDisplayName;
-            // Targets 1 and 5 both find the dashboard greeting and use the same selectors, image,
-            // reference and content hash. Edit them together, or the logout check and the success
-            // check will disagree about what "logged in" means.
-            targetAnchorable1.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
-            targetAnchorable1.IsResponsive = false;
-            targetAnchorable1.InformativeScreenshot = greetingScreenshot;
-            targetAnchorable1.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            // alreadyLoggedInTarget and loginSucceededTarget both find the dashboard greeting and
+            // use the same selectors, image, reference and content hash. Edit them together, or
+            // the logout check and the success check will disagree about what "logged in" means.
+            alreadyLoggedInTarget.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
+            alreadyLoggedInTarget.IsResponsive = false;
+            alreadyLoggedInTarget.InformativeScreenshot = greetingScreenshot;
+            alreadyLoggedInTarget.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = dashboardScopeSelector,
                 Result = null,
@@ -347,17 +347,17 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable1.BrowserURL = dashboardUrl;
+            alreadyLoggedInTarget.BrowserURL = dashboardUrl;
             // Resolution is relative to the scope selector. A matching element in another window
             // or page does not count.
-            targetAnchorable1.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
-            targetAnchorable1.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
+            alreadyLoggedInTarget.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
+            alreadyLoggedInTarget.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
             // Zero leaves the design-time scale unspecified. The recorded rectangle is then only a
             // positioning hint, not a size constraint.
-            targetAnchorable1.DesignTimeScaleFactor = 0;
-            targetAnchorable1.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable1.Guid = alreadyLoggedInTargetGuid;
-            targetAnchorable1.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            alreadyLoggedInTarget.DesignTimeScaleFactor = 0;
+            alreadyLoggedInTarget.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
+            alreadyLoggedInTarget.Guid = alreadyLoggedInTargetGuid;
+            alreadyLoggedInTarget.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = greetingSelector,
                 Result = null,
@@ -366,7 +366,7 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable1.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            alreadyLoggedInTarget.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = greetingFuzzySelector,
                 Result = null,
@@ -377,29 +377,29 @@ namespace UiPath_VelriRen
             };
             // Tried in order: strict selector, then fuzzy selector, then image. An element that
             // lacks the exact attributes can still be matched through the later steps.
-            targetAnchorable1.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
+            alreadyLoggedInTarget.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
                         | UiPath.UIAutomationNext.Enums.TargetSearchSteps.Image;
-            targetAnchorable1.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
+            alreadyLoggedInTarget.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
             // Fuzzy matching accepts a score of 0.5 or higher, across up to 100 candidates. Image
             // matching at line 313 is stricter at 0.8.
-            targetAnchorable1.FuzzyAccuracy = 0.5;
-            targetAnchorable1.FuzzyMatches = 100;
-            targetAnchorable1.ImageBase64 = greetingImage;
+            alreadyLoggedInTarget.FuzzyAccuracy = 0.5;
+            alreadyLoggedInTarget.FuzzyMatches = 100;
+            alreadyLoggedInTarget.ImageBase64 = greetingImage;
             // Rectangle is x, y, width, height in pixels: it starts at 533,196 and spans 850 × 33.
             // It serves only as a positioning hint for the recorded element.
-            targetAnchorable1.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("533, 196, 850, 33")));
-            targetAnchorable1.IsNativeTextCaseSensitive = false;
-            targetAnchorable1.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Any;
-            targetAnchorable1.Accuracy = 0.8;
-            targetAnchorable1.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
+            alreadyLoggedInTarget.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("533, 196, 850, 33")));
+            alreadyLoggedInTarget.IsNativeTextCaseSensitive = false;
+            alreadyLoggedInTarget.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Any;
+            alreadyLoggedInTarget.Accuracy = 0.8;
+            alreadyLoggedInTarget.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
             // Display name only. It holds a recorded address, but matching goes through the
             // selectors, not this text.
-            targetAnchorable1.FriendlyName = greetingFriendlyName;
-            // Reference and ContentHash tie this target to a stored descriptor. Targets 1 and 5
-            // reuse the same pair, so they resolve to the same recorded element.
-            targetAnchorable1.Reference = greetingReference;
-            targetAnchorable1.ContentHash = greetingContentHash;
-            target1.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            alreadyLoggedInTarget.FriendlyName = greetingFriendlyName;
+            // Reference and ContentHash tie this target to a stored descriptor. It shares the pair
+            // with loginSucceededTarget, so they resolve to the same recorded element.
+            alreadyLoggedInTarget.Reference = greetingReference;
+            alreadyLoggedInTarget.ContentHash = greetingContentHash;
+            userNameLabelAnchor.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = userNameLabelSelector,
                 Result = null,
@@ -408,7 +408,7 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            target1.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            userNameLabelAnchor.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = userNameLabelFuzzySelector,
                 Result = null,
@@ -419,28 +419,28 @@ namespace UiPath_VelriRen
             };
             // Anchors leave out the strict Selector step. A label is found only by its fuzzy
             // selector or its image.
-            target1.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
+            userNameLabelAnchor.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
                         | UiPath.UIAutomationNext.Enums.TargetSearchSteps.Image;
-            target1.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
-            target1.FuzzyAccuracy = 0.5;
-            target1.FuzzyMatches = 100;
-            target1.ImageBase64 = userNameLabelImage;
-            target1.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 231, 36, 17")));
-            target1.IsNativeTextCaseSensitive = false;
-            target1.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Label;
-            target1.Accuracy = 0.8;
-            target1.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            target1.FriendlyName = userNameLabelFriendlyName;
+            userNameLabelAnchor.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
+            userNameLabelAnchor.FuzzyAccuracy = 0.5;
+            userNameLabelAnchor.FuzzyMatches = 100;
+            userNameLabelAnchor.ImageBase64 = userNameLabelImage;
+            userNameLabelAnchor.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 231, 36, 17")));
+            userNameLabelAnchor.IsNativeTextCaseSensitive = false;
+            userNameLabelAnchor.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Label;
+            userNameLabelAnchor.Accuracy = 0.8;
+            userNameLabelAnchor.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
+            userNameLabelAnchor.FriendlyName = userNameLabelFriendlyName;
             // The email box is located next to its "Email:" label, so a second email-typed input
             // elsewhere on the page is less likely to be chosen.
-            targetAnchorable2.Anchors = new System.Collections.Generic.List<UiPath.UIAutomationNext.Contracts.ITarget>()
+            userNameInputTarget.Anchors = new System.Collections.Generic.List<UiPath.UIAutomationNext.Contracts.ITarget>()
             {
-                target1
+                userNameLabelAnchor
             };
-            targetAnchorable2.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
-            targetAnchorable2.IsResponsive = false;
-            targetAnchorable2.InformativeScreenshot = userNameInputScreenshot;
-            targetAnchorable2.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            userNameInputTarget.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
+            userNameInputTarget.IsResponsive = false;
+            userNameInputTarget.InformativeScreenshot = userNameInputScreenshot;
+            userNameInputTarget.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = loginPageScopeSelector,
                 Result = null,
@@ -449,13 +449,13 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable2.BrowserURL = loginPageUrl;
-            targetAnchorable2.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
-            targetAnchorable2.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
-            targetAnchorable2.DesignTimeScaleFactor = 0;
-            targetAnchorable2.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable2.Guid = userNameTargetGuid;
-            targetAnchorable2.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            userNameInputTarget.BrowserURL = loginPageUrl;
+            userNameInputTarget.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
+            userNameInputTarget.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
+            userNameInputTarget.DesignTimeScaleFactor = 0;
+            userNameInputTarget.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
+            userNameInputTarget.Guid = userNameTargetGuid;
+            userNameInputTarget.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = userNameInputSelector,
                 Result = null,
@@ -464,7 +464,7 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable2.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            userNameInputTarget.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = userNameInputFuzzySelector,
                 Result = null,
@@ -473,21 +473,21 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable2.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
+            userNameInputTarget.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
                         | UiPath.UIAutomationNext.Enums.TargetSearchSteps.Image;
-            targetAnchorable2.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
-            targetAnchorable2.FuzzyAccuracy = 0.5;
-            targetAnchorable2.FuzzyMatches = 100;
-            targetAnchorable2.ImageBase64 = userNameInputImage;
-            targetAnchorable2.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 252, 412, 29")));
-            targetAnchorable2.IsNativeTextCaseSensitive = false;
-            targetAnchorable2.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.InputBox;
-            targetAnchorable2.Accuracy = 0.8;
-            targetAnchorable2.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable2.FriendlyName = userNameInputFriendlyName;
-            targetAnchorable2.Reference = userNameInputReference;
-            targetAnchorable2.ContentHash = userNameInputContentHash;
-            target2.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            userNameInputTarget.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
+            userNameInputTarget.FuzzyAccuracy = 0.5;
+            userNameInputTarget.FuzzyMatches = 100;
+            userNameInputTarget.ImageBase64 = userNameInputImage;
+            userNameInputTarget.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 252, 412, 29")));
+            userNameInputTarget.IsNativeTextCaseSensitive = false;
+            userNameInputTarget.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.InputBox;
+            userNameInputTarget.Accuracy = 0.8;
+            userNameInputTarget.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
+            userNameInputTarget.FriendlyName = userNameInputFriendlyName;
+            userNameInputTarget.Reference = userNameInputReference;
+            userNameInputTarget.ContentHash = userNameInputContentHash;
+            passwordLabelAnchor.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = passwordLabelSelector,
                 Result = null,
@@ -496,7 +496,7 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            target2.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            passwordLabelAnchor.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = passwordLabelFuzzySelector,
                 Result = null,
@@ -505,28 +505,28 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            target2.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
+            passwordLabelAnchor.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
                         | UiPath.UIAutomationNext.Enums.TargetSearchSteps.Image;
-            target2.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
-            target2.FuzzyAccuracy = 0.5;
-            target2.FuzzyMatches = 100;
-            target2.ImageBase64 = passwordLabelImage;
-            target2.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 294, 60, 17")));
-            target2.IsNativeTextCaseSensitive = false;
-            target2.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Label;
-            target2.Accuracy = 0.8;
-            target2.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            target2.FriendlyName = passwordLabelFriendlyName;
+            passwordLabelAnchor.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
+            passwordLabelAnchor.FuzzyAccuracy = 0.5;
+            passwordLabelAnchor.FuzzyMatches = 100;
+            passwordLabelAnchor.ImageBase64 = passwordLabelImage;
+            passwordLabelAnchor.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 294, 60, 17")));
+            passwordLabelAnchor.IsNativeTextCaseSensitive = false;
+            passwordLabelAnchor.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Label;
+            passwordLabelAnchor.Accuracy = 0.8;
+            passwordLabelAnchor.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
+            passwordLabelAnchor.FriendlyName = passwordLabelFriendlyName;
             // The password box is anchored to its own label in the same way the email box is
             // anchored.
-            targetAnchorable3.Anchors = new System.Collections.Generic.List<UiPath.UIAutomationNext.Contracts.ITarget>()
+            passwordInputTarget.Anchors = new System.Collections.Generic.List<UiPath.UIAutomationNext.Contracts.ITarget>()
             {
-                target2
+                passwordLabelAnchor
             };
-            targetAnchorable3.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
-            targetAnchorable3.IsResponsive = false;
-            targetAnchorable3.InformativeScreenshot = passwordInputScreenshot;
-            targetAnchorable3.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            passwordInputTarget.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
+            passwordInputTarget.IsResponsive = false;
+            passwordInputTarget.InformativeScreenshot = passwordInputScreenshot;
+            passwordInputTarget.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = loginPageScopeSelector,
                 Result = null,
@@ -535,13 +535,13 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable3.BrowserURL = loginPageUrl;
-            targetAnchorable3.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
-            targetAnchorable3.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
-            targetAnchorable3.DesignTimeScaleFactor = 0;
-            targetAnchorable3.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable3.Guid = passwordTargetGuid;
-            targetAnchorable3.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            passwordInputTarget.BrowserURL = loginPageUrl;
+            passwordInputTarget.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
+            passwordInputTarget.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
+            passwordInputTarget.DesignTimeScaleFactor = 0;
+            passwordInputTarget.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
+            passwordInputTarget.Guid = passwordTargetGuid;
+            passwordInputTarget.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = passwordInputSelector,
                 Result = null,
@@ -550,7 +550,7 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable3.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            passwordInputTarget.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = passwordInputFuzzySelector,
                 Result = null,
@@ -559,26 +559,26 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable3.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
+            passwordInputTarget.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
                         | UiPath.UIAutomationNext.Enums.TargetSearchSteps.Image;
-            targetAnchorable3.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
-            targetAnchorable3.FuzzyAccuracy = 0.5;
-            targetAnchorable3.FuzzyMatches = 100;
-            targetAnchorable3.ImageBase64 = passwordInputImage;
-            targetAnchorable3.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 315, 412, 29")));
-            targetAnchorable3.IsNativeTextCaseSensitive = false;
-            targetAnchorable3.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.InputBoxPassword;
-            targetAnchorable3.Accuracy = 0.8;
-            targetAnchorable3.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable3.FriendlyName = passwordInputFriendlyName;
-            targetAnchorable3.Reference = passwordInputReference;
-            targetAnchorable3.ContentHash = passwordInputContentHash;
+            passwordInputTarget.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
+            passwordInputTarget.FuzzyAccuracy = 0.5;
+            passwordInputTarget.FuzzyMatches = 100;
+            passwordInputTarget.ImageBase64 = passwordInputImage;
+            passwordInputTarget.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 315, 412, 29")));
+            passwordInputTarget.IsNativeTextCaseSensitive = false;
+            passwordInputTarget.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.InputBoxPassword;
+            passwordInputTarget.Accuracy = 0.8;
+            passwordInputTarget.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
+            passwordInputTarget.FriendlyName = passwordInputFriendlyName;
+            passwordInputTarget.Reference = passwordInputReference;
+            passwordInputTarget.ContentHash = passwordInputContentHash;
             // The login button needs no anchor. Its submit type and "Login" text are specific
             // enough on this page.
-            targetAnchorable4.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
-            targetAnchorable4.IsResponsive = false;
-            targetAnchorable4.InformativeScreenshot = loginButtonScreenshot;
-            targetAnchorable4.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            loginButtonTarget.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
+            loginButtonTarget.IsResponsive = false;
+            loginButtonTarget.InformativeScreenshot = loginButtonScreenshot;
+            loginButtonTarget.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = loginPageScopeSelector,
                 Result = null,
@@ -587,13 +587,13 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable4.BrowserURL = loginPageUrl;
-            targetAnchorable4.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
-            targetAnchorable4.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
-            targetAnchorable4.DesignTimeScaleFactor = 0;
-            targetAnchorable4.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable4.Guid = loginButtonTargetGuid;
-            targetAnchorable4.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            loginButtonTarget.BrowserURL = loginPageUrl;
+            loginButtonTarget.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
+            loginButtonTarget.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
+            loginButtonTarget.DesignTimeScaleFactor = 0;
+            loginButtonTarget.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
+            loginButtonTarget.Guid = loginButtonTargetGuid;
+            loginButtonTarget.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = loginButtonSelector,
                 Result = null,
@@ -602,7 +602,7 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable4.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            loginButtonTarget.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = loginButtonFuzzySelector,
                 Result = null,
@@ -611,26 +611,26 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable4.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
+            loginButtonTarget.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
                         | UiPath.UIAutomationNext.Enums.TargetSearchSteps.Image;
-            targetAnchorable4.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
-            targetAnchorable4.FuzzyAccuracy = 0.5;
-            targetAnchorable4.FuzzyMatches = 100;
-            targetAnchorable4.ImageBase64 = loginButtonImage;
-            targetAnchorable4.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 391, 51, 29")));
-            targetAnchorable4.IsNativeTextCaseSensitive = false;
-            targetAnchorable4.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Button;
-            targetAnchorable4.Accuracy = 0.8;
-            targetAnchorable4.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable4.FriendlyName = loginButtonFriendlyName;
-            targetAnchorable4.Reference = loginButtonReference;
-            targetAnchorable4.ContentHash = loginButtonContentHash;
+            loginButtonTarget.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
+            loginButtonTarget.FuzzyAccuracy = 0.5;
+            loginButtonTarget.FuzzyMatches = 100;
+            loginButtonTarget.ImageBase64 = loginButtonImage;
+            loginButtonTarget.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("535, 391, 51, 29")));
+            loginButtonTarget.IsNativeTextCaseSensitive = false;
+            loginButtonTarget.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Button;
+            loginButtonTarget.Accuracy = 0.8;
+            loginButtonTarget.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
+            loginButtonTarget.FriendlyName = loginButtonFriendlyName;
+            loginButtonTarget.Reference = loginButtonReference;
+            loginButtonTarget.ContentHash = loginButtonContentHash;
             // A second check of the greeting, this time after the click, to confirm that the login
             // succeeded.
-            targetAnchorable5.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
-            targetAnchorable5.IsResponsive = false;
-            targetAnchorable5.InformativeScreenshot = greetingScreenshot;
-            targetAnchorable5.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            loginSucceededTarget.Visibility = UiPath.UIAutomationNext.Enums.NElementVisibility.Visible;
+            loginSucceededTarget.IsResponsive = false;
+            loginSucceededTarget.InformativeScreenshot = greetingScreenshot;
+            loginSucceededTarget.ScopeSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = dashboardScopeSelector,
                 Result = null,
@@ -639,13 +639,13 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable5.BrowserURL = dashboardUrl;
-            targetAnchorable5.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
-            targetAnchorable5.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
-            targetAnchorable5.DesignTimeScaleFactor = 0;
-            targetAnchorable5.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
-            targetAnchorable5.Guid = loginSucceededTargetGuid;
-            targetAnchorable5.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            loginSucceededTarget.BrowserURL = dashboardUrl;
+            loginSucceededTarget.SelectionStrategy = UiPath.UIAutomationNext.Enums.SelectorStrategy.RelativeFullSelector;
+            loginSucceededTarget.PositioningType = UiPath.UIAutomationNext.Enums.NPositioningMatchType.Automatic;
+            loginSucceededTarget.DesignTimeScaleFactor = 0;
+            loginSucceededTarget.Version = UiPath.UIAutomationNext.Enums.NTargetVersion.V4;
+            loginSucceededTarget.Guid = loginSucceededTargetGuid;
+            loginSucceededTarget.FullSelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = greetingSelector,
                 Result = null,
@@ -654,7 +654,7 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable5.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
+            loginSucceededTarget.FuzzySelectorArgument = new System.Activities.InArgument<string>(new System.Activities.Expressions.Literal<string>()
             {
                 Value = greetingFuzzySelector,
                 Result = null,
@@ -663,20 +663,20 @@ namespace UiPath_VelriRen
             {
                 EvaluationOrder = -1
             };
-            targetAnchorable5.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
+            loginSucceededTarget.SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector | UiPath.UIAutomationNext.Enums.TargetSearchSteps.FuzzySelector 
                         | UiPath.UIAutomationNext.Enums.TargetSearchSteps.Image;
-            targetAnchorable5.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
-            targetAnchorable5.FuzzyAccuracy = 0.5;
-            targetAnchorable5.FuzzyMatches = 100;
-            targetAnchorable5.ImageBase64 = greetingImage;
-            targetAnchorable5.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("533, 196, 850, 33")));
-            targetAnchorable5.IsNativeTextCaseSensitive = false;
-            targetAnchorable5.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Any;
-            targetAnchorable5.Accuracy = 0.8;
-            targetAnchorable5.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
-            targetAnchorable5.FriendlyName = greetingFriendlyName;
-            targetAnchorable5.Reference = greetingReference;
-            targetAnchorable5.ContentHash = greetingContentHash;
+            loginSucceededTarget.TargetType = UiPath.UIAutomationNext.Enums.TargetType.NativeSelector;
+            loginSucceededTarget.FuzzyAccuracy = 0.5;
+            loginSucceededTarget.FuzzyMatches = 100;
+            loginSucceededTarget.ImageBase64 = greetingImage;
+            loginSucceededTarget.DesignTimeRectangle = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("533, 196, 850, 33")));
+            loginSucceededTarget.IsNativeTextCaseSensitive = false;
+            loginSucceededTarget.ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Any;
+            loginSucceededTarget.Accuracy = 0.8;
+            loginSucceededTarget.CvType = UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType.Any;
+            loginSucceededTarget.FriendlyName = greetingFriendlyName;
+            loginSucceededTarget.Reference = greetingReference;
+            loginSucceededTarget.ContentHash = greetingContentHash;
             // Steps inside the card, in order: log out if already signed in, type the email, type
             // the password, click Login, verify the greeting. Typing into a page that still shows
             // the dashboard would fail, which is why the logout must come first.
@@ -764,7 +764,7 @@ namespace UiPath_VelriRen
                         EnableIfExists = true, 
                         EnableIfNotExists = true, 
                         DelayBefore = null, 
-                        Target = targetAnchorable1, 
+                        Target = alreadyLoggedInTarget, 
                         InUiElement = null, 
                         OutUiElement = null, 
                         ScopeIdentifier = null, 
@@ -802,7 +802,7 @@ namespace UiPath_VelriRen
                         VerifyOptions = null, 
                         AlterIfDisabled = null, 
                         InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.SameAsCard, 
-                        Target = targetAnchorable2, 
+                        Target = userNameInputTarget, 
                         Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         DelayAfter = null, 
                         DelayBefore = null, 
@@ -843,7 +843,7 @@ namespace UiPath_VelriRen
                         VerifyOptions = null, 
                         AlterIfDisabled = null, 
                         InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.SameAsCard, 
-                        Target = targetAnchorable3, 
+                        Target = passwordInputTarget, 
                         Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         DelayAfter = null, 
                         DelayBefore = null, 
@@ -897,7 +897,7 @@ namespace UiPath_VelriRen
                             EvaluationOrder = -1
                         }, 
                         InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.SameAsCard, 
-                        Target = targetAnchorable4, 
+                        Target = loginButtonTarget, 
                         Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
                         DelayAfter = null, 
                         DelayBefore = null, 
@@ -967,7 +967,7 @@ namespace UiPath_VelriRen
                         EnableIfExists = true, 
                         EnableIfNotExists = true, 
                         DelayBefore = null, 
-                        Target = targetAnchorable5, 
+                        Target = loginSucceededTarget, 
                         InUiElement = null, 
                         OutUiElement = null, 
                         ScopeIdentifier = null, 
