@@ -228,8 +228,8 @@ namespace UiPath_VelriRen
             string booleanLiteralDisplayName = "Literal<Boolean>";
             string urlArgumentName = "URL";
             string invokeCheckBrowserDisplayName = "Invoke Check browser exists workflow";
-            System.Activities.ActivityAction<object> activityActionTyped = new System.Activities.ActivityAction<object>();
-            System.Activities.DelegateInArgument<object> delegateInArg = new System.Activities.DelegateInArgument<object>();
+            System.Activities.ActivityAction<object> browserAction = new System.Activities.ActivityAction<object>();
+            System.Activities.DelegateInArgument<object> sessionDataArgument = new System.Activities.DelegateInArgument<object>();
             // Name of the single argument the application card passes to its body. The body never
             // reads it, but the card's Body must be an ActivityAction<object> to be accepted.
             string sessionDataArgumentName = "WSSessionData";
@@ -329,9 +329,9 @@ namespace UiPath_VelriRen
             string mainSequenceDisplayName = "Login";
             // The card's body takes one delegate argument. It is named, not bound, because nothing
             // inside reads session data.
-            delegateInArg.Name = sessionDataArgumentName;
-            activityActionTyped.Argument = delegateInArg;
-            activityActionTyped.DisplayName = browserActionDisplayName;
+            sessionDataArgument.Name = sessionDataArgumentName;
+            browserAction.Argument = sessionDataArgument;
+            browserAction.DisplayName = browserActionDisplayName;
             // alreadyLoggedInTarget and loginSucceededTarget both find the dashboard greeting and
             // use the same selectors, image, reference and content hash. Edit them together, or
             // the logout check and the success check will disagree about what "logged in" means.
@@ -680,7 +680,7 @@ namespace UiPath_VelriRen
             // Steps inside the card, in order: log out if already signed in, type the email, type
             // the password, click Login, verify the greeting. Typing into a page that still shows
             // the dashboard would fail, which is why the logout must come first.
-            activityActionTyped.Handler = (System.Activities.Statements.Sequence)this.Init(new System.Activities.Statements.Sequence()
+            browserAction.Handler = (System.Activities.Statements.Sequence)this.Init(new System.Activities.Statements.Sequence()
             {
                 Activities = 
                 {
@@ -1055,7 +1055,7 @@ namespace UiPath_VelriRen
                     (UiPath.UIAutomationNext.Activities.NApplicationCard)this.Init(new UiPath.UIAutomationNext.Activities.NApplicationCard()
                     {
                         OCREngine = null, 
-                        Body = activityActionTyped, 
+                        Body = browserAction, 
                         TargetApp = null, 
                         ContinueOnError = null, 
                         Timeout = new System.Activities.InArgument<double>(new Microsoft.VisualBasic.Activities.VisualBasicValue<double>(timeoutExpression)), 
