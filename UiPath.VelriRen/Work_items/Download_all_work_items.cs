@@ -206,11 +206,12 @@ namespace UiPath_VelriRen.Work_items
             // Shared by both targets, along with the scope selector, reference and content hash
             // below.
             const string informativeScreenshot = "dbc4191de7c1ba26371a94e9b0f00a05.png";
-            // Both targets look for the table only inside a page whose title is exactly this text.
+            // Both targets look only inside a page whose title is exactly this text.
             // A change to the page title stops both from matching.
             const string scopeSelector = "<html title='ACME System 1 - Work Items' />";
-            // Both the table and the next-page link are found with this same selector.
             const string tableSelector = "<webctrl tag='TABLE' />";
+            // The link that opens the next page of work items; the last page has none.
+            const string nextLinkSelector = "<webctrl tag='A' aaname='Next' />";
             const string targetReference = "R-tCXHHCf02Oi2KphFNhyQ/SUt8Zeuo-EW6HjlhsYp2XA";
             const string targetContentHash = "yq2ffpMAqUilKmvI9mBegA";
             // This Visual Basic text is evaluated against the TimeoutDesired argument by name and
@@ -230,17 +231,17 @@ namespace UiPath_VelriRen.Work_items
                 DesignTimeScaleFactor = 0d,
                 Version = default(UiPath.UIAutomationNext.Enums.NTargetVersion),
                 Guid = "64484b45-9765-400c-a348-ff1d5af0abc6",
-                FullSelectorArgument = new System.Activities.InArgument<string>(tableSelector),
+                FullSelectorArgument = new System.Activities.InArgument<string>(nextLinkSelector),
                 SearchSteps = UiPath.UIAutomationNext.Enums.TargetSearchSteps.Selector,
                 TargetType = default(UiPath.UIAutomationNext.Enums.TargetType),
                 FuzzyAccuracy = 0.5,
                 FuzzyMatches = 100,
                 DesignTimeRectangle = new System.Drawing.Rectangle(534, 286, 848, 363),
                 IsNativeTextCaseSensitive = false,
-                ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Table,
+                ElementType = UiPath.UIAutomationNext.Enums.UIElementType.Link,
                 Accuracy = 0.8,
                 CvType = default(UiPath.UIAutomationNext.Models.CV.UIVisionCategoryType),
-                FriendlyName = "'TABLE'",
+                FriendlyName = "'Next'",
                 Reference = targetReference,
                 ContentHash = targetContentHash,
             };

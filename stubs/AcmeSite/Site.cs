@@ -12,6 +12,8 @@ namespace AcmeSite
         private const string TitlePrefix = "ACME System 1 - ";
         private const string LogIn = "!login", LogOut = "!logout", Search = "!search", ShowAll = "!showall", Reset = "!reset";
         private const string VendorSearchPath = "/invoices/search-by-vendor/";
+        private const string WorkItemsPath = "/work-items", PageQuery = "?page=";
+        private const int WorkItemsPerPage = 10;
 
         private readonly string dataFile;
         private readonly List<Dictionary<string, string>> users;
@@ -45,7 +47,7 @@ namespace AcmeSite
             var route = raw.ToLowerInvariant();
             if (route == "/login" || session?.User == null) return LogInPage();
             if (route == "/" || route == "/home" || route == "/dashboard") return Dashboard(session);
-            if (route == "/work-items") return WorkItemsPage();
+            if (route == WorkItemsPath) return WorkItemsPage(PageNumber(path));
             if (route == "/invoices/search") return SearchPage();
             if (route == "/invoices") return ResultsPage(Invoices, "/invoices");
             if (route.StartsWith(VendorSearchPath, StringComparison.Ordinal))
@@ -110,6 +112,12 @@ namespace AcmeSite
         private static string Input(Page page, string type) =>
             page.Elements.FirstOrDefault(e => e.Tag == "INPUT" && e.Type == type)?.Value ?? "";
 
+        private static int PageNumber(string path)
+        {
+            var at = path.IndexOf(PageQuery, StringComparison.OrdinalIgnoreCase);
+            return at >= 0 && int.TryParse(path.Substring(at + PageQuery.Length), out var number) ? number : 1;
+        }
+
         private static string StripQuery(string path)
         {
             path ??= "/";
@@ -148,9 +156,19 @@ namespace AcmeSite
             return MakePage("Dashboard", "/home", true, null, new Element("H1", $"Welcome, {name} to System 1."));
         }
 
-        private Page WorkItemsPage() => MakePage("Work Items", "/work-items", true, null,
-            new Element("P", "Please find below your work items. They need to be completed in the order specified by your manager."),
-            Table(WorkItems));
+        /// <summary>One page of the work items, with a Next link while later pages follow.</summary>
+        private Page WorkItemsPage(int number)
+        {
+            var pages = Math.Max(1, (WorkItems.Count + WorkItemsPerPage - 1) / WorkItemsPerPage);
+            number = Math.Clamp(number, 1, pages);
+            var content = new List<Element>
+            {
+                new Element("P", "Please find below your work items. They need to be completed in the order specified by your manager."),
+                Table(WorkItems.Skip((number - 1) * WorkItemsPerPage).Take(WorkItemsPerPage)),
+            };
+            if (number < pages) content.Add(new Element("A", "Next") { Action = WorkItemsPath + PageQuery + (number + 1) });
+            return MakePage("Work Items", number == 1 ? WorkItemsPath : WorkItemsPath + PageQuery + number, true, null, content.ToArray());
+        }
 
         private static Page SearchPage() => MakePage("Search", "/invoices/search", true, null,
             new Element("P", "You may search based on the Vendor's TaxID OR based on the Invoice Number."),

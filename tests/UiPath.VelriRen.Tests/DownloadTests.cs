@@ -22,6 +22,19 @@ namespace UiPath.VelriRen.Tests
         }
 
         [Fact]
+        public void DownloadAllWorkItemsReadsEveryPageOfALongList()
+        {
+            var signedIn = Run.Of(Run.Login).Succeeded();
+            var items = signedIn.Browser.Site.WorkItems;
+            for (var id = 7003; id <= 7012; id++)
+                items.Add(new() { ["WIID"] = id.ToString(), ["Description"] = "Review", ["Type"] = "WI1", ["Status"] = "Open", ["Date"] = "2025-01-04" });
+
+            var run = Run.After(signedIn, "Work items\\Download all work items.xaml").Succeeded();
+
+            Assert.Equal(Enumerable.Range(7001, 12).Select(id => id.ToString()), Rows((DataTable)run.Values["ExtractedWorkItems"]).Select(r => r[0]));
+        }
+
+        [Fact]
         public void DownloadAllInvoicesHandsBackEveryInvoice()
         {
             var table = (DataTable)SignedIn("Invoices\\Download all invoices.xaml").Values["ExtractedInvoices"];
